@@ -10,7 +10,7 @@ Imports System.Math
 Imports System.Globalization.CultureInfo
 
 Public Class AdjustmentService
-    Public Shared connstrASO As String = "Data Source=192.168.1.201;Initial Catalog=ASO;Persist Security Info=True;User ID=sa;Password=YOUR_PASSWORD "
+    Public Shared connstrASO As String = System.Configuration.ConfigurationManager.ConnectionStrings("ASOConnectionString2").ConnectionString
 
     Public Shared Sub InsertAdjustmentPPay系統微調(ByVal TmpTable2 As DataTable, ByVal Tmpdate As String)
         If Tmpdate = "" Then Exit Sub

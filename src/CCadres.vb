@@ -6,8 +6,8 @@ Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
 Public Class CCadres
-    Public Shared connstr As String = "Data Source=192.168.1.209;Initial Catalog=LantaDex;Persist Security Info=True;User ID=sa;Password=<password> "
-    Public Shared connstrASO As String = "Data Source=192.168.1.201;Initial Catalog=ASO;Persist Security Info=True;User ID=sa;Password=<password> "
+    Public Shared connstr As String = System.Configuration.ConfigurationManager.ConnectionStrings("XyHrConnectionString").ConnectionString
+    Public Shared connstrASO As String = System.Configuration.ConfigurationManager.ConnectionStrings("ASOConnectionString2").ConnectionString
     Public Shared strSqlEmployee所有在職人員和部門 As String = "select code,dept,ZhiWu from ZlEmployee WHERE State<9"
     ''' <summary>
     ''' The aliases name1 and name2 are used by the group lookups. name2 is matched against the dept
@@ -154,7 +154,7 @@ Public Class CCadres
         Else
             Tmptable本月排假資料每人統計 = ((Tmp每天的加班薪) + (50 * (Math.Max(Tmp出勤天數 - Tmp應出勤天數, 0)))) * (IIf(Tmp出勤率 > 1, 1, Tmp出勤率)) * (IIf(Tmp達成率 > 1, 1, Tmp達成率))
         End If
-        Return GetTmp幹部封頂加班費
+        Return Tmptable本月排假資料每人統計
     End Function
 
 
@@ -382,7 +382,7 @@ Public Class CCadres
             CAbsenteeismAndLate幹部 = CDbl(TmpList.Item(0))
             TmpLate = CDbl(TmpList.Item(1))
         ElseIf Type = "Late" Then
-            CAbsenteeismAndLate幹部 = TmpLate
+            CAbsenteeismAndLate幹部 = CDbl(PayrollDataAccess.GetAbsenteeismAndLate(Code, TmpDate).Item(1))
         End If
     End Function
 

@@ -4,8 +4,8 @@ Imports System.Web.UI.WebControls
 Imports System.Web.UI
 
 Public Class CMonthly
-    Public Shared connstr As String = "Data Source=203.0.113.209;Initial Catalog=XyHr;Persist Security Info=True;User ID=sa;Password=YOUR_PASSWORD "
-    Public Shared connstrASO As String = "Data Source=203.0.113.201;Initial Catalog=ASO;Persist Security Info=True;User ID=sa;Password=YOUR_PASSWORD "
+    Public Shared connstr As String = System.Configuration.ConfigurationManager.ConnectionStrings("XyHrConnectionString").ConnectionString
+    Public Shared connstrASO As String = System.Configuration.ConfigurationManager.ConnectionStrings("ASOConnectionString2").ConnectionString
     Public Shared TmpStr品管部門 As String = "('7','7001','7002')"
     Public Shared TmpStr樣品部門 As String = "('5300')"
     Public Shared TmpStr保安部門 As String = "('2600')"

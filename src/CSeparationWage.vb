@@ -7,9 +7,9 @@ Imports CrystalDecisions.CrystalReports.Engine
 Public Class CSeparationWage
 
     Private customerReport As New CrystalDecisions.CrystalReports.Engine.ReportDocument()
-    Public Shared connstr As String = "Data Source=192.168.1.209;Initial Catalog=LantaDex;Persist Security Info=True;User ID=sa;Password=<password> "
+    Public Shared connstr As String = System.Configuration.ConfigurationManager.ConnectionStrings("XyHrConnectionString").ConnectionString
 
-    Public Shared connstrASO As String = "Data Source=192.168.1.201;Initial Catalog=ASO;Persist Security Info=True;User ID=sa;Password=<password> "
+    Public Shared connstrASO As String = System.Configuration.ConfigurationManager.ConnectionStrings("ASOConnectionString2").ConnectionString
 
     Public Shared TmpStr品管部門 As String = "('7','7001','7002')"
     Public Shared TmpStr樣品部門 As String = "('5300')"

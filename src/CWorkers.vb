@@ -6,8 +6,8 @@ Imports System.Web.UI.WebControls
 Imports System.Web.UI
 Imports System.Drawing.Color
 Public Class CWorkers
-    Public Shared connstr As String = "Data Source=192.168.1.209;Initial Catalog=XyHr;Persist Security Info=True;User ID=sa;Password=YOUR_PASSWORD "
-    Public Shared connstrASO As String = "Data Source=192.168.1.201;Initial Catalog=ASO;Persist Security Info=True;User ID=sa;Password=YOUR_PASSWORD "
+    Public Shared connstr As String = System.Configuration.ConfigurationManager.ConnectionStrings("XyHrConnectionString").ConnectionString
+    Public Shared connstrASO As String = System.Configuration.ConfigurationManager.ConnectionStrings("ASOConnectionString2").ConnectionString
     Private Shared connstrTE As String = "Data Source=192.168.1.201;Initial Catalog=TE;Persist Security Info=True;User ID=sa;Password=YOUR_PASSWORD"
     Public Shared strSql多項在職人員資料件資 As String = "SELECT Q.Code,Q.Name,Dept=ZlDept.LongName," & _
        "TYPE=E_ZhiWu.Name,Q.PyDate,PayType =(CASE jxfs WHEN 01 THEN '計件' ELSE '月薪'END) " & _
@@ -362,7 +362,7 @@ Public Class CWorkers
         Dim TmpTableDept As New DataTable
         TmpTableDept.Columns.Add(New DataColumn("Dept_code", Type.GetType("System.String")))
         TmpTableDept.Columns.Add(New DataColumn("Dept_name", Type.GetType("System.String")))
-        TmpTableDept.Columns.Add(New DataColumn("money", Type.GetType("System.decimal")))
+        TmpTableDept.Columns.Add(New DataColumn("money", Type.GetType("System.Decimal")))
         TmpTableDept.Rows.Add(TmpTableDept.NewRow)
         For i = 0 To TmpTable.Rows.Count - 1
             j = Check部門COUNT(TmpTableDept, TmpTable員工基本資料.Rows(i)("deptcode").ToString.Trim)
@@ -382,7 +382,7 @@ Public Class CWorkers
         Dim i, j, k As Integer
         Dim TmpTableDept As New DataTable
         TmpTableDept.Columns.Add(New DataColumn("Dept_code", Type.GetType("System.String")))
-        TmpTableDept.Columns.Add(New DataColumn("money", Type.GetType("System.decimal")))
+        TmpTableDept.Columns.Add(New DataColumn("money", Type.GetType("System.Decimal")))
         TmpTableDept.Rows.Add(TmpTableDept.NewRow)
         For i = 0 To TmpTable.Rows.Count - 1
             j = Check部門COUNT(TmpTableDept, TmpTable員工基本資料.Rows(i)("deptcode").ToString.Trim)
@@ -417,7 +417,7 @@ Public Class CWorkers
         TmpTable.Columns.Add(New DataColumn("deptname", Type.GetType("System.String")))
         TmpTable.Columns.Add(New DataColumn("ddno", Type.GetType("System.String")))
         TmpTable.Columns.Add(New DataColumn("cpcode", Type.GetType("System.String")))
-        TmpTable.Columns.Add(New DataColumn("Amoney", Type.GetType("System.decimal")))
+        TmpTable.Columns.Add(New DataColumn("Amoney", Type.GetType("System.Decimal")))
         For i = 0 To Tmptable工序件資.Rows.Count - 1
             If Tmptable工序件資.Rows(i)("Amoney").ToString <> "" Then
                 TmpTable.Rows.Add(TmpTable.NewRow)
@@ -507,7 +507,7 @@ Public Class CWorkers
             ReturnAbsenteeism = TmpArrayList(0)
             Late = TmpArrayList(1)
         ElseIf Type = "Late" Then
-            ReturnAbsenteeism = Late
+            ReturnAbsenteeism = PayrollDataAccess.GetAbsenteeismAndLate(Code, TmpDate)(1)
         End If
         Return ReturnAbsenteeism
     End Function
@@ -906,7 +906,7 @@ Public Class CWorkers
         TmpView2 = SqlDataSource2.Select(New DataSourceSelectArguments)
         TmpTable = New DataTable
         TmpTable.Columns.Add(New DataColumn("Dept_code", Type.GetType("System.String")))
-        TmpTable.Columns.Add(New DataColumn("money", Type.GetType("System.decimal")))
+        TmpTable.Columns.Add(New DataColumn("money", Type.GetType("System.Decimal")))
         TmpTable.Rows.Add(TmpTable.NewRow)
         For I = 0 To TmpView1.Count - 1
             For J = 0 To TmpView2.Count - 1

@@ -4,8 +4,8 @@ Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
 Public Class MakeSalary
-    Public Shared connstr As String = "Data Source=192.168.1.209;Initial Catalog=XyHr;Persist Security Info=True;User ID=sa;Password=<password> "
-    Public Shared connstrASO As String = "Data Source=192.168.1.201;Initial Catalog=ASO;Persist Security Info=True;User ID=sa;Password=<password> "
+    Public Shared connstr As String = System.Configuration.ConfigurationManager.ConnectionStrings("XyHrConnectionString").ConnectionString
+    Public Shared connstrASO As String = System.Configuration.ConfigurationManager.ConnectionStrings("ASOConnectionString2").ConnectionString
     Public Shared strSql多項在職人員資料扣款 As String = "SELECT Q.Code,Q.Name,Dept=ZlDept.LongName,TYPE=E_ZhiWu.Name,Q.PyDate,PayType =(CASE jxfs WHEN 01 THEN '計件' ELSE '月薪'END) ,Dept2=ZlDept.Name,TYPECODE=E_ZhiWu.CODE,Deptcode=ZlDept.code FROM ZlEmployee Q LEFT JOIN ZlDept ON Q.Dept = ZlDept.Code LEFT JOIN E_ZhiWu ON Q.ZhiWu = E_ZhiWu.Code WHERE State < 9 and E_ZhiWu.Name is not null and ZlDept.LongName <> '台幹' "
     Public Shared strSqlEmployee幹部工種名稱 As String = "('6207','6201','620016','6301','6302','6303','6304','62004','6205','6206','6204','620017','6203','6305','6306','62007','62008','62009','62010','62013','62012','620014','620015','62014','118')"
     Public Shared strSql多項在職人員資料幹部扣款 As String = "SELECT Q.Code,Q.Name,Dept=ZlDept.LongName,TYPE=E_ZhiWu.Name,Q.PyDate,PayType =(CASE jxfs WHEN 01 THEN '計件' ELSE '月薪'END) ,Dept2=ZlDept.Name,TYPECODE=E_ZhiWu.CODE,Deptcode=ZlDept.code FROM ZlEmployee Q LEFT JOIN ZlDept ON Q.Dept = ZlDept.Code LEFT JOIN E_ZhiWu ON Q.ZhiWu = E_ZhiWu.Code WHERE State < 9 and E_ZhiWu.Name is not null and ZlDept.LongName <> '台幹' and q.jxfs =02 and E_ZhiWu.Code in" & strSqlEmployee幹部工種名稱

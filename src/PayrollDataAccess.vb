@@ -2,9 +2,9 @@ Imports System.Web.UI
 Imports System.Web.UI.WebControls
 
 Public Class PayrollDataAccess
-    Public Shared connstr As String = "Data Source=192.168.1.209;Initial Catalog=XyHr;Persist Security Info=True;User ID=sa;Password=PASSWORD_PLACEHOLDER "
-    Public Shared connstrASO As String = "Data Source=192.168.1.201;Initial Catalog=ASO;Persist Security Info=True;User ID=sa;Password=PASSWORD_PLACEHOLDER "
-    Public Shared connstrTestTable2 As String = "Data Source=192.168.1.201;Initial Catalog=TestTable2;Persist Security Info=True;User ID=sa;Password=PASSWORD_PLACEHOLDER "
+    Public Shared connstr As String = System.Configuration.ConfigurationManager.ConnectionStrings("XyHrConnectionString").ConnectionString
+    Public Shared connstrASO As String = System.Configuration.ConfigurationManager.ConnectionStrings("ASOConnectionString2").ConnectionString
+    Public Shared connstrTestTable2 As String = System.Configuration.ConfigurationManager.ConnectionStrings("TestTable2ConnectionString").ConnectionString
     Public Shared strSqlEmployee在職員工 As String = "SELECT Code, Name from ZlEmployee WHERE State<9"
     Public Shared strSql在職人員的TABLE As String = "SELECT Q.Code, Q.Name ,Deptcode = ZlDept.code,Dept=ZlDept.LongName,TYPE=E_ZhiWu.Name,TYPECODE=E_ZhiWu.CODE FROM ZlEmployee Q LEFT JOIN ZlDept ON Q.Dept = ZlDept.Code LEFT JOIN E_ZhiWu ON Q.ZhiWu = E_ZhiWu.Code WHERE State<9 and E_ZhiWu.Name is not null and ZlDept.LongName <> '台幹'"
     Public Shared TmpStr針車部門 As String = "('6201','6202','6203','6205','6206','6207','6208','6209','6210','6211','6212')"
@@ -494,7 +494,7 @@ Public Class PayrollDataAccess
         Dim Sql As New SqlDataSource(PayrollDataAccess.connstr, strSql多項在職人員資料幹部 + TmpStr + " or E_ZhiWu.Name in (select zh2.name from EmpDiaoZhi dz left join E_ZhiWu as zh2 on dz.newzhiwu= zh2.code where dz.NewZhiWu <> dz.OldZhiWu and dz.fdate  = (select max(fdate) from EmpDiaoZhi where newcode = dz.oldzhiwu and fdate <= '" & PayrollDataAccess.TransLastDateNO(TmpDate, 0) & "') and dz.newcode = Q.Code and zh2.Code in " & strSqlEmployee幹部工種名稱 & ")) and Q.PyDate <'" & TransLastDateNO(TmpDate, 1) & "' and Q.ID Not in (" & TmpID & ") order by dept")
         Dim Dv As System.Data.DataView
         Dv = Sql.Select(New DataSourceSelectArguments())
-        Return Dv.ToTable("test", True, "Code", "Name", "Dept", "TYPE", "PyDate", "PayType", "Dept2", "TYPECODE", "DeptCode")
+        Return Dv.ToTable("test", True, "Code", "Name", "Dept", "TYPE", "PyDate", "PayType", "Dept2", "TYPECODE", "Job_TypeCode", "DeptCode")
     End Function
     Public Shared Function Get各組對應課別(ByVal TmpDate As String) As DataTable
 

@@ -6,7 +6,7 @@ Imports System.Web.UI.WebControls
 Public Class Verification
 
 
-    Public Shared connstrASO As String = "Data Source=192.168.1.201;Initial Catalog=ASO;Persist Security Info=True;User ID=sa;Password=YOUR_PASSWORD "
+    Public Shared connstrASO As String = System.Configuration.ConfigurationManager.ConnectionStrings("ASOConnectionString2").ConnectionString
 
     ''' <summary>
     ''' Returns the required working days for the given date, as text. Only the first matching

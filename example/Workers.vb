@@ -1,0 +1,10 @@
+' Commands of the Workers jobs.
+Public Module Workers
+    Public Function Run(ByVal command As String, ByVal args() As String) As Boolean
+        Select Case command
+            Case Else
+                Return False
+        End Select
+        Return True
+    End Function
+End Module
