@@ -666,7 +666,7 @@ Public Class PayrollDataAccess
         Dim Tmp As String = ""
         For i = 0 To Tmptable.Rows.Count - 1
             If Tmptable.Rows(i).Item(0).ToString.Trim = Detp.ToString.Trim Then
-                Tmp = Tmptable.Rows(i).Item(1).ToString
+                Tmp = Tmptable.Rows(i).Item(2).ToString
             End If
         Next
         Return Tmp
@@ -676,7 +676,7 @@ Public Class PayrollDataAccess
         Dim Tmp As String = ""
         For i = 0 To Tmptable.Rows.Count - 1
             If Tmptable.Rows(i).Item(0).ToString.Trim = Detp.ToString.Trim Then
-                Tmp = Tmptable.Rows(i).Item(2).ToString
+                Tmp = Tmptable.Rows(i).Item(1).ToString
             End If
         Next
         Return Tmp
