@@ -1211,6 +1211,7 @@ Public Class CSeparationWage
                 Table.Rows(0).Item("SixSoneQbonus") = TmpTable當月.Rows(0).Item("SixSoneQbonus")
                 Table.Rows(0).Item("HighestOvertime") = TmpTable當月.Rows(0).Item("HighestOvertime")
                 Table.Rows(0).Item("Smoney") = TmpTable當月.Rows(0).Item("Smoney")
+                Table.Rows(0).Item("Tpay") = Table.Rows(0).Item("smoney") - Tmp當月扣款.Rows(0).Item("WTotal")
                 Table.Rows(0).Item("Date1") = TmpTable上月.Rows(0).Item("Hire_Date1")
 
             End If
@@ -1229,6 +1230,7 @@ Public Class CSeparationWage
                 Table.Rows(1).Item("SixSoneQbonus") = TmpTable上月.Rows(0).Item("SixSoneQbonus")
                 Table.Rows(1).Item("HighestOvertime") = TmpTable上月.Rows(0).Item("HighestOvertime")
                 Table.Rows(1).Item("Smoney") = TmpTable上月.Rows(0).Item("Smoney")
+                Table.Rows(1).Item("Tpay") = Table.Rows(1).Item("smoney") - Tmp上月扣款.Rows(0).Item("WTotal")
                 Table.Rows(1).Item("Date1") = TmpTable上月.Rows(0).Item("Hire_Date1")
             End If
         Next

@@ -86,6 +86,8 @@ Public Class LeaversTests
         Assert.Equal(122.5, Value(merged, 0, "Wtotal"))
         Assert.Equal(1870, Value(merged, 1, "Smoney"))
         Assert.Equal(62, Value(merged, 1, "Wtotal"))
+        Assert.Equal(1720 / 21.75 * 13 + 150 + 160 + 15 + 135 + 80 - 122.5, Value(merged, 0, "Tpay"), 2)
+        Assert.Equal(1808, Value(merged, 1, "Tpay"))
     End Sub
 
     <Fact>
