@@ -231,7 +231,7 @@ CREATE TABLE Expectations (
 )
 GO
 CREATE TABLE NationalHolidays (
-    date datetime NULL,
+    date nvarchar(20) NULL,  -- dates as text: MakeSalary.GetTmp特例月份 compares it with a yyyyMM key, which fails on datetime
     ONTE nvarchar(100) NULL
 )
 GO

@@ -111,13 +111,13 @@ Public Module TSqlFunctions
         Return v Is Nothing OrElse TypeOf v Is DBNull
     End Function
 
-    ''' <summary>Date-looking text to the canonical form; anything else unchanged (used where a value meets a datetime column).</summary>
+    ''' <summary>Text to the canonical date form, or error 241 as SQL Server gives when text that is no date meets a datetime column.</summary>
     Public Function NormalizeDate(v As Object) As Object
         If IsNull(v) Then Return Nothing
         If TypeOf v Is String Then
             Dim dt As DateTime
             If ParseDate(CStr(v), dt) Then Return Canonical(dt)
-            Return v
+            Throw New TSqlException("Conversion failed when converting date and/or time from character string.", 241)
         End If
         Dim d2 As DateTime
         If ToDate(v, d2) Then Return Canonical(d2)

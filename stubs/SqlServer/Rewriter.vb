@@ -557,7 +557,7 @@ Public Class Rewriter
         If action = "dt" Then
             If s = e AndAlso T(s).Kind = TK.Str Then
                 Dim dt As DateTime
-                If ParseDate(T(s).Text, dt) Then T(s) = New Tok(TK.Str, Canonical(dt))
+                If ParseDate(T(s).Text, dt) Then T(s) = New Tok(TK.Str, Canonical(dt)) Else Wrap(s, e, "tsql_dt")
             Else
                 Wrap(s, e, "tsql_dt")
             End If
