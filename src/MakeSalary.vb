@@ -267,7 +267,7 @@ Public Class MakeSalary
                     sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Tax").ToString) & ",Borrowing="
                     sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Borrowing").ToString) & ",Other="
                     sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Other").ToString) & ",WTotal="
-                    sql = sql & CInt(FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("WTotal").ToString)) + GetSpecialWTotal(TmpPaychargeDB.Rows(TmpIndex)("CODE"), Get特殊扣款(TmpDate), TmpDate) & ",Date='"
+                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("WTotal").ToString) + GetSpecialWTotal(TmpPaychargeDB.Rows(TmpIndex)("CODE"), Get特殊扣款(TmpDate), TmpDate) & ",Date='"
                     sql = sql & TmpDate & "' where CODE='" & TmpPaychargeDB.Rows(TmpIndex)("CODE") & "' and  Date ='" & TmpDate & "'"
                     If TmpPaychargeDB.Rows(TmpIndex)("CODE").ToString <> "" Then
                         PayrollDataAccess.SETValuesUpdate(sql)

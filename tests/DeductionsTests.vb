@@ -1,0 +1,175 @@
+Imports System.Data.SqlClient
+
+Public Class DeductionsTests
+    Private Shared Sub Start()
+        StandIn.Start("ASO=deductions_aso.sql", "XyHr=deductions_xyhr.sql")
+    End Sub
+
+    Private Shared Sub Execute(ByVal sql As String)
+        Using conn As New SqlConnection(Configuration.ConfigurationManager.ConnectionStrings("ASOConnectionString2").ConnectionString)
+            conn.Open()
+            Using cmd As New SqlCommand(sql, conn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Private Shared Function Row(ByVal table As DataTable, ByVal code As String) As DataRow
+        Return table.Select("CODE='" & code & "'").Single()
+    End Function
+
+    Private Shared Sub AssertColumns(ByVal row As DataRow, ByVal names As String, ParamArray values() As Double)
+        Dim columns() As String = names.Split(","c)
+        For i As Integer = 0 To columns.Length - 1
+            Assert.True(Math.Abs(values(i) - CDbl(row(columns(i)))) < 0.000001, columns(i) & ": expected " & values(i) & ", got " & row(columns(i)).ToString())
+        Next
+    End Sub
+
+    Private Const Deductions As String = "Fulldays,Adays,sdays,Arate,Fcard,Fcolthes,Meals,cabinet,CouplesRoom,Absenteeism,Late,NAttendance,Fine,SocialSecurity,Ginsurance,Ucard,Tax,Borrowing,Other,WTotal"
+
+    <Fact>
+    Public Sub D1_stores_the_piece_rate_deductions_of_the_month()
+        Start()
+        Dim payTable As DataTable = StandIn.Rows("select * from PieceRateWorkers where date='201905' and version=3")
+        MakeSalary.InsertPayChargeForAll扣款(MakeSalary.TransTableV3扣款(payTable, "201905", 1, "自動"), "201905")
+
+        Dim stored As DataTable = StandIn.Rows("select * from PayCharge where date='201905'")
+        Assert.Equal(3, stored.Rows.Count)
+        ' May 2019: 31 days less 4 Sundays and 1 May; 3 late marks = 0.6 x 50; tax (4200 - 3500) x 3%.
+        AssertColumns(Row(stored, "A001"), Deductions, 26, 26, 26, 1, 35, 45, 60, 0, 0, 0, 30, 0, 20, 250, 2, 0, 21, 0, 0, 463)
+        ' 20 of 26 days: meals 2 a day; 4 h absent at 3400 / 20 / 8.5 x 3; WTotal adds the 152 carried in SpecialCharge.
+        AssertColumns(Row(stored, "A002"), Deductions, 26, 20, 26, 0.77, 0, 0, 40, 100, 0, 240, 5, 0, 0, 0, 2, 30, 0, 0, 0, 569)
+        Assert.Equal("成型組", Row(stored, "A002")("DEPT"))
+        Assert.Equal(New Date(2019, 4, 10), Row(stored, "A002")("Hire_Date2"))
+    End Sub
+
+    <Fact>
+    Public Sub D1_inserts_once_then_updates_the_same_rows()
+        Start()
+        Dim payTable As DataTable = StandIn.Rows("select * from MonthlySalaryOfCadres where date='201905'")
+        MakeSalary.InsertPayChargeForAll扣款(MakeSalary.TransTableV3扣款(payTable, "201905", 2, "自動"), "201905")
+        Dim first As DataTable = StandIn.Rows("select * from PayCharge where date='201905'")
+        ' 24 of 26 days: 8% of the 3000 base pay; 2 late marks = 0.3 x Fbonus 200; tax (3900 - 240 - 3500) x 3%.
+        AssertColumns(Row(first, "B001"), "Arate,Meals,CouplesRoom,Late,NAttendance,SocialSecurity,Tax,WTotal", 0.92, 48, 200, 60, 240, 300, 4.8, 854.8)
+        AssertColumns(Row(first, "B002"), "Arate,NAttendance,Tax,WTotal", 0, 2500, 0, 2782)
+
+        Execute("INSERT INTO FactoryClothes (code, MONEY, date) VALUES ('B001', 50, '201905')")
+        MakeSalary.InsertPayChargeForAll扣款(MakeSalary.TransTableV3扣款(payTable, "201905", 2, "自動"), "201905")
+        Dim second As DataTable = StandIn.Rows("select * from PayCharge where date='201905'")
+        Assert.Equal(2, second.Rows.Count)
+        Assert.Equal(Row(first, "B001")("SEQ"), Row(second, "B001")("SEQ"))
+        AssertColumns(Row(second, "B001"), "Fcolthes,Tax,WTotal", 50, 4.8, 904.8)
+        AssertColumns(Row(second, "B002"), "WTotal", 2782)
+        Assert.Equal(1, StandIn.Rows("select * from PayCharge where date='201904'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub D2_carries_social_security_of_people_without_pay_into_next_month()
+        Start()
+        MakeSalary.InsertSpecialCharge特殊扣款(MakeSalary.GetSpecialCharge名單("201905"), "201905")
+
+        Dim carried As DataTable = StandIn.Rows("select * from SpecialCharge where Date='201906'")
+        Assert.Equal(2, carried.Rows.Count)
+        AssertColumns(Row(carried, "S001"), "SocialSecurity,Ginsurance,WTotal", 300, 2, 302)
+        AssertColumns(Row(carried, "B002"), "SocialSecurity,Ginsurance,WTotal", 280, 2, 282)
+        Assert.Equal(1, StandIn.Rows("select * from SpecialCharge where Date='201905'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub D3_recomputes_a_cadre_tax_and_total_after_a_manual_edit()
+        Start()
+        Execute("INSERT INTO PayCharge (CODE, Fcard, Fcolthes, Meals, cabinet, CouplesRoom, Absenteeism, Late, NAttendance, Fine, SocialSecurity, Ginsurance, Ucard, Tax, Borrowing, Other, WTotal, Date) " &
+                "VALUES ('C001', 0, 0, 60, 0, 0, 0, 150, 0, 0, 350, 2, 0, 50, 500, 0, 1112, '201905')")
+        MakeSalary.UpdateTaxForCardes稅金(MakeSalary.GetCadresMoney調整後("201905"), "201905")
+
+        ' 6000 - 1500 edited: tax (4500 - 3500) x 3%.
+        AssertColumns(StandIn.Rows("select * from PayCharge where date='201905'").Rows(0), "Tax,WTotal", 30, 1092)
+    End Sub
+
+    <Fact>
+    Public Sub D4_deletes_one_month_only()
+        Start()
+        Execute("INSERT INTO PayCharge (CODE, WTotal, Date) VALUES ('A001', 463, '201905')")
+        MakeSalary.Delete質料("PayCharge", "201905")
+
+        Dim left As DataTable = StandIn.Rows("select Date from PayCharge")
+        Assert.Equal({"201904"}, left.Rows.Cast(Of DataRow)().Select(Function(r) r("Date").ToString()).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub D5_lookups_return_the_stored_values()
+        Start()
+        Assert.Equal("152", MakeSalary.Find日期("201905", MakeSalary.Get特殊扣款("201905"), "WTotal"))
+        Assert.Equal("針車課", MakeSalary.C部門對應的課別("針車一組", PayrollDataAccess.Get各組對應課別("201905")))
+        Dim worktime As DataTable = MakeSalary.GetAdaysWagePaper("201905")
+        Assert.Equal(2, MakeSalary.CNWORKTIME扣款("A001", worktime, MakeSalary.CWorkDays扣款("201905")))
+        Assert.Equal(1, MakeSalary.CNWORKTIME扣款("A001", worktime, 1))
+        Dim roster As DataTable = MakeSalary.GetBaseDataPayCharge("201905")
+        Assert.Equal(7, roster.Rows.Count)
+        Assert.Equal("計件", Row(roster, "A002")("PayType"))
+        Assert.Equal("月薪", Row(roster, "C001")("PayType"))
+    End Sub
+
+    <Fact>
+    Public Sub A1_fills_the_adjustments_and_stores_them_for_CWorkers()
+        Start()
+        Dim view As DataTable = StandIn.Rows("select DeptCode, DEPT, CODE, NAME, Job_type=JOB_TYPE, Arate, Smoney, lastPpay=LastPpay from PieceRateWorkers where date='201905' and version=2 " &
+                                             "union all select DeptCode, DEPT, CODE, NAME, JOB_TYPE, Arate, Smoney, LastPpay from CadresValuebonus where DATE='201905'")
+        view.Columns.Add("State")
+        For Each name As String In {"Adjust", "SysAdJust", "HandRate", "ASmoney", "FullDayAverage", "StandardAverage"}
+            view.Columns.Add(name, GetType(Double))
+        Next
+        Dim t As DataTable = AdjustmentService.TransADD微調資訊系統微調(view, "201905", 1.1, 1.2)
+        AdjustmentService.InsertAdjustmentPPay系統微調(t, "201905")
+
+        ' 車工 of 針車一組 at full attendance: paid 3500, expected 4400 on average; (4400 - 3500) x 110%.
+        AssertColumns(Row(t, "A001"), "HandRate,FullDayAverage,StandardAverage,SysAdJust,ASmoney", 110, 3500, 4400, 990, 4990)
+        Assert.Equal("非針車", Row(t, "A002")("State"))
+        AssertColumns(Row(t, "A002"), "SysAdJust,ASmoney", 0, 3400)
+        ' 組長: (6500 from CadresValuebonusSpec - 6000) x 120%.
+        AssertColumns(Row(t, "C001"), "HandRate,FullDayAverage,StandardAverage,SysAdJust,ASmoney", 120, 6000, 6500, 600, 6600)
+        Dim stored As DataTable = CWorkers.Get系統應發調整("201905")
+        Assert.Equal(4, stored.Rows.Count)
+        AssertColumns(Row(stored, "A003"), "SysAdJust", 990)
+        AssertColumns(Row(stored, "C001"), "SysAdJust", 600)
+    End Sub
+
+    <Fact>
+    Public Sub Tax_brackets_over_3500_capped_at_50()
+        Assert.Equal(0.0, MakeSalary.CTAX扣款(3500))
+        Assert.Equal(3.0, MakeSalary.CTAX扣款(3600), 6)
+        Assert.Equal(45.0, MakeSalary.CTAX扣款(5000), 6)
+        Assert.Equal(15.0, MakeSalary.CTAX扣款(4000), 6)
+        Assert.Equal(50.0, MakeSalary.CTAX扣款(5050), 6)
+        Assert.Equal(50.0, MakeSalary.CTAX扣款(9000), 6)
+    End Sub
+
+    <Fact>
+    Public Sub Lateness_steps_of_a_base_by_pay_type()
+        Dim marks As New DataTable()
+        marks.Columns.Add("CODE")
+        marks.Columns.Add("ChiDaoCs", GetType(Integer))
+        Dim fullBonus As New DataTable()
+        fullBonus.Columns.Add("Code")
+        fullBonus.Columns.Add("Fbonus", GetType(Double))
+        fullBonus.Columns.Add("date")
+        fullBonus.Rows.Add("X", 200, "201905")
+        Dim people As New DataTable()
+        people.Columns.Add("PayType")
+        people.Columns.Add("Job_TypeCode")
+        people.Columns.Add("Hire_Date2", GetType(Date))
+        people.Rows.Add("計件", "6011", New Date(2019, 1, 1))
+        people.Rows.Add("月薪", "62008", New Date(2018, 11, 17))   ' 195 days before 31 May
+        people.Rows.Add("月薪", "62008", New Date(2018, 11, 18))
+        people.Rows.Add("月薪", "7001", New Date(2019, 1, 1))
+        Dim bases() As Double = {50, 150, 50, 200}
+        Dim steps() As Double = {0, 0.1, 0.3, 0.6, 1, 1}
+        For count As Integer = 0 To 5
+            marks.Rows.Clear()
+            marks.Rows.Add("X", count)
+            For i As Integer = 0 To people.Rows.Count - 1
+                Assert.Equal(bases(i) * steps(count), MakeSalary.CLate扣款("X", fullBonus, marks, people, i, New Date(2019, 5, 31), "201905"), 6)
+            Next
+        Next
+    End Sub
+End Class
