@@ -40,6 +40,7 @@ Public Class DeductionsTests
         ' 20 of 26 days: meals 2 a day; 4 h absent at 3400 / 20 / 8.5 x 3; WTotal adds the 152 carried in SpecialCharge.
         AssertColumns(Row(stored, "A002"), Deductions, 26, 20, 26, 0.77, 0, 0, 40, 100, 0, 240, 5, 0, 0, 0, 2, 30, 0, 0, 0, 569)
         Assert.Equal("成型組", Row(stored, "A002")("DEPT"))
+        Assert.Equal("成型組", Row(stored, "A003")("DEPT"))   ' moved there on 10 May
         Assert.Equal(New Date(2019, 4, 10), Row(stored, "A002")("Hire_Date2"))
     End Sub
 

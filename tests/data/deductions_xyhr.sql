@@ -20,3 +20,4 @@ INSERT INTO Kq_ResultD (EmpID, FDate, ChiDaoCs, ZaoTuiCs, KgSj, B1SbTime, B1XbTi
 INSERT INTO Kq_ResultD (EmpID, FDate, ChiDaoCs, ZaoTuiCs, KgSj, B1SbTime, B1XbTime, ScqZbsj, YcqZbsj) VALUES (6, '2019-05-02', 3, 1, 0, 0, 12480, 208, 8)
 INSERT INTO Kq_Qqdj (EmpID, QqType, Q0Date, Q1Date, QqDays) VALUES (2, 'G_shiJ', '2019-05-13', '2019-05-14', 2)
 INSERT INTO EmpChengFa (EmpID, FDate, cfje) VALUES (1, '2019-05-15', 20)
+INSERT INTO EmpDiaoZhi (EmpID, NewCode, FDate, OldDept, NewDept, OldZhiWu, NewZhiWu, OldJxfs, NewJxfs) VALUES (3, 'A003', '2019-05-10', '6201', '6303', '6011', '6011', '01', '01')
