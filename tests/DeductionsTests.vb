@@ -131,7 +131,9 @@ Public Class DeductionsTests
         AssertColumns(Row(t, "C001"), "HandRate,FullDayAverage,StandardAverage,SysAdJust,ASmoney", 120, 6000, 6500, 600, 6600)
         Dim stored As DataTable = CWorkers.Get系統應發調整("201905")
         Assert.Equal(4, stored.Rows.Count)
+        AssertColumns(Row(stored, "A001"), "SysAdJust", 990)
         AssertColumns(Row(stored, "A003"), "SysAdJust", 990)
+        AssertColumns(CWorkers.Get系統應發調整("201904").Rows(0), "SysAdJust", 50)
         AssertColumns(Row(stored, "C001"), "SysAdJust", 600)
     End Sub
 

@@ -33,3 +33,5 @@ INSERT INTO SocialSecurity (name, code, Charge, date) VALUES ('林五', 'S001', 
 INSERT INTO SpecialCharge (name, code, SocialSecurity, Ginsurance, WTotal, Date) VALUES ('李二', 'A002', 150, 2, 152, '201905')
 INSERT INTO PayCharge (DeptCode, NAME, CODE, WTotal, Date) VALUES ('6201', '王一', 'A001', 400, '201904')
 INSERT INTO DBDeptPeferenceSpec (BD_NAME, DEPT_CODE, DEPT_NAME, DEPT_LongNAME, BD_Short_NAME, date) VALUES ('針車課', '6201', '針車一組', '針車一組', '針車', '201905')
+INSERT INTO SysAdjustment (Dept, Code, Name, Job_type, Arate, State, Smoney, lastPpay, Adjust, SysAdJust, HandRate, ASmoney, FullDayAverage, StandardAverage, Date) VALUES ('針車一組', 'A001', '王一', '車工', 1, '針車', 4000, 3900, 0, 123, 100, 4123, 3600, 3723, '201905')
+INSERT INTO SysAdjustment (Dept, Code, Name, Job_type, Arate, State, Smoney, lastPpay, Adjust, SysAdJust, HandRate, ASmoney, FullDayAverage, StandardAverage, Date) VALUES ('針車一組', 'A001', '王一', '車工', 1, '針車', 3900, 3800, 0, 50, 100, 3950, 3700, 3750, '201904')
