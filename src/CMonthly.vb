@@ -623,7 +623,7 @@ Public Class CMonthly
 
             MonthlySalaryOfCadresDataTable1.Rows.Add(MonthlySalaryOfCadresDataTable1.NewRow())
             strJOB_TYPE = PayrollDataAccess.GetJobTypeCode(TmpTableX.Rows(I).Item("CODE"), TmpTableX.Rows(I).Item("TYPECODE"), YearMonth)
-            MonthlySalaryOfCadresDataTable1.Rows(I).Item("DEPT") = PayrollDataAccess.Get當月部門LongData(TmpTableX.Rows(I).Item("CODE"), TmpTableX.Rows(I).Item("Dept2"), YearMonth)
+            MonthlySalaryOfCadresDataTable1.Rows(I).Item("DEPT") = PayrollDataAccess.Get當月部門LongData(TmpTableX.Rows(I).Item("CODE"), TmpTableX.Rows(I).Item("Dept"), YearMonth)
             MonthlySalaryOfCadresDataTable1.Rows(I).Item("NAME") = TmpTableX.Rows(I).Item("NAME")
             MonthlySalaryOfCadresDataTable1.Rows(I).Item("CODE") = TmpTableX.Rows(I).Item("CODE")
             MonthlySalaryOfCadresDataTable1.Rows(I).Item("JOB_TYPE") = PayrollDataAccess.GetJobTypeData(TmpTableX.Rows(I).Item("CODE"), TmpTableX.Rows(I).Item("type"), YearMonth)
