@@ -21,7 +21,7 @@ Public Module Workers
                 Dim s As DataTable = CWorkers.GetTmpTable計薪(args(0))
                 Program.Print("TransTmpTable計薪", CWorkers.TransTmpTable計薪(s, args(0)))
             Case "W4" ' W4 <month>
-                Program.Print("Trans部門計件總和", CWorkers.Trans部門計件總和(Program.Query(CWorkers.connstrASO, DeptView, args(0)), args(0)))
+                Program.Print("Trans部門計件總和", CWorkers.Trans部門計件總和(Summary(args(0)), args(0)))
             Case "W5" ' W5 <month> <code> <job type code>
                 Dim m As String = args(0), code As String = args(1)
                 Program.Print("GetASvalue", CWorkers.GetASvalue(args(2), m))
@@ -41,6 +41,10 @@ Public Module Workers
         "RateReached,complement,HighestOvertime,Smoney,SEMoney,LastPpay,SERate,Overhead,OTCRate from PieceRateWorkers"
 
     ' The page's per-department summary of the stored month (final version 3, with its deductions and edits).
+    Public Function Summary(ByVal m As String) As DataTable
+        Return Program.Query(CWorkers.connstrASO, DeptView, m)
+    End Function
+
     Private Const DeptView As String = "select p.DeptCode,p.DEPT,seq=0,members=count(*),Fulldays=sum(p.Fulldays),Adays=sum(p.Adays),Arate=sum(p.Arate)," &
         "Fbonus=sum(p.Fbonus),TCinvestment=sum(p.TCinvestment),TCinvestmentSupport=sum(p.TCinvestmentSupport),SSubsidies=sum(p.SSubsidies),PTIME=sum(p.PTIME)," &
         "AOvalue=sum(p.AOvalue),RateReached=sum(p.RateReached),complement=sum(p.complement),HighestOvertime=sum(p.HighestOvertime),Smoney=sum(p.Smoney)," &

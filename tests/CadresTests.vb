@@ -11,17 +11,6 @@ Public Class CadresTests
         Return CCadres.GetCadresTable(M)
     End Function
 
-    Private Shared Function Row(ByVal table As DataTable, ByVal column As String, ByVal value As String) As DataRow
-        Return table.Select(column & " = '" & value & "'").Single()
-    End Function
-
-    Private Shared Sub AssertFields(ByVal row As DataRow, ByVal fields As String, ParamArray values() As Double)
-        Dim names() As String = fields.Split(","c)
-        For i As Integer = 0 To names.Length - 1
-            Assert.True(Math.Abs(values(i) - CDbl(row(names(i)))) < 0.00001, names(i) & ": expected " & values(i) & ", got " & row(names(i)).ToString())
-        Next
-    End Sub
-
     ' String columns are enough: the lookups read every value through ToString, CDbl or CInt.
     Private Shared Function Table(ByVal columns As String, ParamArray rows()() As String) As DataTable
         Dim t As New DataTable()
@@ -41,17 +30,17 @@ Public Class CadresTests
         Assert.Equal({"C01", "C02", "C03", "C04", "C05"}, t.Rows.Cast(Of DataRow)().Select(Function(r) r("CODE").ToString()).OrderBy(Function(c) c).ToArray())
         ' C01, 課長 of type 4 over three groups: 27 of 26 days; output 130000 against 127000 expected;
         ' 7 members against 30 a group; 6S average (90+80+85)/3; overtime 400 + 50 for the day over 26.
-        AssertFields(Row(t, "CODE", "C01"), "Adays,Arate,Expectations,SelfEx,Bsalary,Fbonus,ARatePay,AOvalue,ASvalue,RateReached,SValuebonus,NOMembers,Smembers,MembersRatebonus,SixSoneQbonus,HighestOvertime,Smoney,LastPpay",
+        Expect.Fields(Expect.Row(t, "CODE", "C01"), "Adays,Arate,Expectations,SelfEx,Bsalary,Fbonus,ARatePay,AOvalue,ASvalue,RateReached,SValuebonus,NOMembers,Smembers,MembersRatebonus,SixSoneQbonus,HighestOvertime,Smoney,LastPpay",
                      27, 1.0385, 5290, 6000, 1740, 150, 20000, 130000, 127000, 1.0236, 921.24, 7, 90, 46.68, 255, 450, 3562.92, 5100)
         ' C04, 副組長 of type 2: 20 of 25 days, so no attendance bonus and the target prorated to
         ' 45000 * 25 / 26; value rate 40000 against the whole section's 127000.
-        AssertFields(Row(t, "CODE", "C04"), "Arate,Bsalary,Fbonus,ARvalue,RateReached,SValuebonus,RateSValue,RateValuebonus,SixSoneQbonus,HighestOvertime,Smoney",
+        Expect.Fields(Expect.Row(t, "CODE", "C04"), "Arate,Bsalary,Fbonus,ARvalue,RateReached,SValuebonus,RateSValue,RateValuebonus,SixSoneQbonus,HighestOvertime,Smoney",
                      0.8, 1600, 0, 43269.2308, 0.9244, 443.712, 0.315, 75.6, 96, 184.88, 2400.192)
-        Assert.Equal(New Date(2019, 2, 1), CDate(Row(t, "CODE", "C04")("Hire_Date2")))
+        Assert.Equal(New Date(2019, 2, 1), CDate(Expect.Row(t, "CODE", "C04")("Hire_Date2")))
         ' C02 (type 3, value rate 100000 / 97000), C03 (type 1), C05 (hired 1 Jan: bonus 50).
-        AssertFields(Row(t, "CODE", "C02"), "Smembers,RateSValue,RateValuebonus,Smoney", 0, 1.0309, 515.45, 3741.125)
-        AssertFields(Row(t, "CODE", "C03"), "NOMembers,MembersRatebonus,HighestOvertime,Smoney", 3, 40, 400, 3433.04)
-        AssertFields(Row(t, "CODE", "C05"), "Fbonus,HighestOvertime,Smoney", 50, 350, 3136.68)
+        Expect.Fields(Expect.Row(t, "CODE", "C02"), "Smembers,RateSValue,RateValuebonus,Smoney", 0, 1.0309, 515.45, 3741.125)
+        Expect.Fields(Expect.Row(t, "CODE", "C03"), "NOMembers,MembersRatebonus,HighestOvertime,Smoney", 3, 40, 400, 3433.04)
+        Expect.Fields(Expect.Row(t, "CODE", "C05"), "Fbonus,HighestOvertime,Smoney", 50, 350, 3136.68)
     End Sub
 
     <Fact>
@@ -63,9 +52,9 @@ Public Class CadresTests
         ' members are numbered, then its total row.
         Assert.Equal({5, 8, 6, 1, 3, 2, 4, 7, 9, 0}, s.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("seq"))).ToArray())
         Assert.Equal({"課長合計", "副課長合計", "組長合計", "副組長合計", "0"}, s.Rows.Cast(Of DataRow)().Skip(5).Select(Function(r) r("DEPT").ToString()).ToArray())
-        AssertFields(Row(s, "DEPT", "組長合計"), "members,Adays,Arate,Smoney,SocialSecurity,Tax,WTotal", 2, 57, 2.1923, 6569.72, 200, 10, 210)
-        AssertFields(Row(s, "DEPT", "副組長合計"), "Smoney,EDITH", 2400.192, 50)
-        AssertFields(Row(s, "DEPT", "課長合計"), "Smoney,LastPpay", 3562.92, 5100)
+        Expect.Fields(Expect.Row(s, "DEPT", "組長合計"), "members,Adays,Arate,Smoney,SocialSecurity,Tax,WTotal", 2, 57, 2.1923, 6569.72, 200, 10, 210)
+        Expect.Fields(Expect.Row(s, "DEPT", "副組長合計"), "Smoney,EDITH", 2400.192, 50)
+        Expect.Fields(Expect.Row(s, "DEPT", "課長合計"), "Smoney,LastPpay", 3562.92, 5100)
     End Sub
 
     <Fact>

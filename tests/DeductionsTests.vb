@@ -14,17 +14,6 @@ Public Class DeductionsTests
         End Using
     End Sub
 
-    Private Shared Function Row(ByVal table As DataTable, ByVal code As String) As DataRow
-        Return table.Select("CODE='" & code & "'").Single()
-    End Function
-
-    Private Shared Sub AssertColumns(ByVal row As DataRow, ByVal names As String, ParamArray values() As Double)
-        Dim columns() As String = names.Split(","c)
-        For i As Integer = 0 To columns.Length - 1
-            Assert.True(Math.Abs(values(i) - CDbl(row(columns(i)))) < 0.000001, columns(i) & ": expected " & values(i) & ", got " & row(columns(i)).ToString())
-        Next
-    End Sub
-
     Private Const Deductions As String = "Fulldays,Adays,sdays,Arate,Fcard,Fcolthes,Meals,cabinet,CouplesRoom,Absenteeism,Late,NAttendance,Fine,SocialSecurity,Ginsurance,Ucard,Tax,Borrowing,Other,WTotal"
 
     <Fact>
@@ -36,12 +25,12 @@ Public Class DeductionsTests
         Dim stored As DataTable = StandIn.Rows("select * from PayCharge where date='201905'")
         Assert.Equal(3, stored.Rows.Count)
         ' May 2019: 31 days less 4 Sundays and 1 May; 3 late marks = 0.6 x 50; tax (4200 - 3500) x 3%.
-        AssertColumns(Row(stored, "A001"), Deductions, 26, 26, 26, 1, 35, 45, 60, 0, 0, 0, 30, 0, 20, 250, 2, 0, 21, 0, 0, 463)
+        Expect.Fields(Expect.Row(stored, "CODE", "A001"), Deductions, 26, 26, 26, 1, 35, 45, 60, 0, 0, 0, 30, 0, 20, 250, 2, 0, 21, 0, 0, 463)
         ' 20 of 26 days: meals 2 a day; 4 h absent at 3400 / 20 / 8.5 x 3; WTotal adds the 152 carried in SpecialCharge.
-        AssertColumns(Row(stored, "A002"), Deductions, 26, 20, 26, 0.77, 0, 0, 40, 100, 0, 240, 5, 0, 0, 0, 2, 30, 0, 0, 0, 569)
-        Assert.Equal("成型組", Row(stored, "A002")("DEPT"))
-        Assert.Equal("成型組", Row(stored, "A003")("DEPT"))   ' moved there on 10 May
-        Assert.Equal(New Date(2019, 4, 10), Row(stored, "A002")("Hire_Date2"))
+        Expect.Fields(Expect.Row(stored, "CODE", "A002"), Deductions, 26, 20, 26, 0.77, 0, 0, 40, 100, 0, 240, 5, 0, 0, 0, 2, 30, 0, 0, 0, 569)
+        Assert.Equal("成型組", Expect.Row(stored, "CODE", "A002")("DEPT"))
+        Assert.Equal("成型組", Expect.Row(stored, "CODE", "A003")("DEPT"))   ' moved there on 10 May
+        Assert.Equal(New Date(2019, 4, 10), Expect.Row(stored, "CODE", "A002")("Hire_Date2"))
     End Sub
 
     <Fact>
@@ -51,16 +40,16 @@ Public Class DeductionsTests
         MakeSalary.InsertPayChargeForAll扣款(MakeSalary.TransTableV3扣款(payTable, "201905", 2, "自動"), "201905")
         Dim first As DataTable = StandIn.Rows("select * from PayCharge where date='201905'")
         ' 24 of 26 days: 8% of the 3000 base pay; 2 late marks = 0.3 x Fbonus 200; tax (3900 - 240 - 3500) x 3%.
-        AssertColumns(Row(first, "B001"), "Arate,Meals,CouplesRoom,Late,NAttendance,SocialSecurity,Tax,WTotal", 0.92, 48, 200, 60, 240, 300, 4.8, 854.8)
-        AssertColumns(Row(first, "B002"), "Arate,NAttendance,Tax,WTotal", 0, 2500, 0, 2782)
+        Expect.Fields(Expect.Row(first, "CODE", "B001"), "Arate,Meals,CouplesRoom,Late,NAttendance,SocialSecurity,Tax,WTotal", 0.92, 48, 200, 60, 240, 300, 4.8, 854.8)
+        Expect.Fields(Expect.Row(first, "CODE", "B002"), "Arate,NAttendance,Tax,WTotal", 0, 2500, 0, 2782)
 
         Execute("INSERT INTO FactoryClothes (code, MONEY, date) VALUES ('B001', 50, '201905')")
         MakeSalary.InsertPayChargeForAll扣款(MakeSalary.TransTableV3扣款(payTable, "201905", 2, "自動"), "201905")
         Dim second As DataTable = StandIn.Rows("select * from PayCharge where date='201905'")
         Assert.Equal(2, second.Rows.Count)
-        Assert.Equal(Row(first, "B001")("SEQ"), Row(second, "B001")("SEQ"))
-        AssertColumns(Row(second, "B001"), "Fcolthes,Tax,WTotal", 50, 4.8, 904.8)
-        AssertColumns(Row(second, "B002"), "WTotal", 2782)
+        Assert.Equal(Expect.Row(first, "CODE", "B001")("SEQ"), Expect.Row(second, "CODE", "B001")("SEQ"))
+        Expect.Fields(Expect.Row(second, "CODE", "B001"), "Fcolthes,Tax,WTotal", 50, 4.8, 904.8)
+        Expect.Fields(Expect.Row(second, "CODE", "B002"), "WTotal", 2782)
         Assert.Equal(1, StandIn.Rows("select * from PayCharge where date='201904'").Rows.Count)
     End Sub
 
@@ -71,8 +60,8 @@ Public Class DeductionsTests
 
         Dim carried As DataTable = StandIn.Rows("select * from SpecialCharge where Date='201906'")
         Assert.Equal(2, carried.Rows.Count)
-        AssertColumns(Row(carried, "S001"), "SocialSecurity,Ginsurance,WTotal", 300, 2, 302)
-        AssertColumns(Row(carried, "B002"), "SocialSecurity,Ginsurance,WTotal", 280, 2, 282)
+        Expect.Fields(Expect.Row(carried, "CODE", "S001"), "SocialSecurity,Ginsurance,WTotal", 300, 2, 302)
+        Expect.Fields(Expect.Row(carried, "CODE", "B002"), "SocialSecurity,Ginsurance,WTotal", 280, 2, 282)
         Assert.Equal(1, StandIn.Rows("select * from SpecialCharge where Date='201905'").Rows.Count)
     End Sub
 
@@ -84,7 +73,7 @@ Public Class DeductionsTests
         MakeSalary.UpdateTaxForCardes稅金(MakeSalary.GetCadresMoney調整後("201905"), "201905")
 
         ' 6000 - 1500 edited: tax (4500 - 3500) x 3%.
-        AssertColumns(StandIn.Rows("select * from PayCharge where date='201905'").Rows(0), "Tax,WTotal", 30, 1092)
+        Expect.Fields(StandIn.Rows("select * from PayCharge where date='201905'").Rows(0), "Tax,WTotal", 30, 1092)
     End Sub
 
     <Fact>
@@ -107,8 +96,8 @@ Public Class DeductionsTests
         Assert.Equal(1, MakeSalary.CNWORKTIME扣款("A001", worktime, 1))
         Dim roster As DataTable = MakeSalary.GetBaseDataPayCharge("201905")
         Assert.Equal(7, roster.Rows.Count)
-        Assert.Equal("計件", Row(roster, "A002")("PayType"))
-        Assert.Equal("月薪", Row(roster, "C001")("PayType"))
+        Assert.Equal("計件", Expect.Row(roster, "CODE", "A002")("PayType"))
+        Assert.Equal("月薪", Expect.Row(roster, "CODE", "C001")("PayType"))
     End Sub
 
     <Fact>
@@ -124,17 +113,17 @@ Public Class DeductionsTests
         AdjustmentService.InsertAdjustmentPPay系統微調(t, "201905")
 
         ' 車工 of 針車一組 at full attendance: paid 3500, expected 4400 on average; (4400 - 3500) x 110%.
-        AssertColumns(Row(t, "A001"), "HandRate,FullDayAverage,StandardAverage,SysAdJust,ASmoney", 110, 3500, 4400, 990, 4990)
-        Assert.Equal("非針車", Row(t, "A002")("State"))
-        AssertColumns(Row(t, "A002"), "SysAdJust,ASmoney", 0, 3400)
+        Expect.Fields(Expect.Row(t, "CODE", "A001"), "HandRate,FullDayAverage,StandardAverage,SysAdJust,ASmoney", 110, 3500, 4400, 990, 4990)
+        Assert.Equal("非針車", Expect.Row(t, "CODE", "A002")("State"))
+        Expect.Fields(Expect.Row(t, "CODE", "A002"), "SysAdJust,ASmoney", 0, 3400)
         ' 組長: (6500 from CadresValuebonusSpec - 6000) x 120%.
-        AssertColumns(Row(t, "C001"), "HandRate,FullDayAverage,StandardAverage,SysAdJust,ASmoney", 120, 6000, 6500, 600, 6600)
+        Expect.Fields(Expect.Row(t, "CODE", "C001"), "HandRate,FullDayAverage,StandardAverage,SysAdJust,ASmoney", 120, 6000, 6500, 600, 6600)
         Dim stored As DataTable = CWorkers.Get系統應發調整("201905")
         Assert.Equal(4, stored.Rows.Count)
-        AssertColumns(Row(stored, "A001"), "SysAdJust", 990)
-        AssertColumns(Row(stored, "A003"), "SysAdJust", 990)
-        AssertColumns(CWorkers.Get系統應發調整("201904").Rows(0), "SysAdJust", 50)
-        AssertColumns(Row(stored, "C001"), "SysAdJust", 600)
+        Expect.Fields(Expect.Row(stored, "CODE", "A001"), "SysAdJust", 990)
+        Expect.Fields(Expect.Row(stored, "CODE", "A003"), "SysAdJust", 990)
+        Expect.Fields(CWorkers.Get系統應發調整("201904").Rows(0), "SysAdJust", 50)
+        Expect.Fields(Expect.Row(stored, "CODE", "C001"), "SysAdJust", 600)
     End Sub
 
     <Fact>

@@ -5,10 +5,6 @@ Public Class MonthlyTests
         StandIn.Start("ASO=monthly_aso.sql", "XyHr=monthly_xyhr.sql")
     End Sub
 
-    Private Shared Function Row(ByVal table As DataTable, ByVal column As String, ByVal value As String) As DataRow
-        Return table.Select(column & "='" & value & "'")(0)
-    End Function
-
     <Fact>
     Public Sub M1_stores_one_row_per_monthly_employee_with_base_pay()
         StartMonthly()
@@ -21,7 +17,7 @@ Public Class MonthlyTests
         Assert.Equal("M001 M002 M003 M004 M005 M006 M008", String.Join(" ", stored.Rows.Cast(Of DataRow)().Select(Function(r) r("CODE"))))
         ' Office clerk, no rate of his own: 27.5 days of 26, overtime 1.5 days at 1720/21.75 a day,
         ' force bonus 100 (capped), full-attendance bonus 50; last month's pay from April.
-        Dim m006 As DataRow = Row(stored, "CODE", "M006")
+        Dim m006 As DataRow = Expect.Row(stored, "CODE", "M006")
         Assert.Equal("1100", m006("DeptCode"))
         Assert.Equal("111", m006("Job_TypeCode"))
         Assert.Equal(New Date(2019, 1, 7), CDate(m006("Hire_Date1")))
@@ -39,13 +35,13 @@ Public Class MonthlyTests
         Assert.Equal(1800 + 1.5 * 1720 / 21.75 + 50 + 100, CDbl(m006("Ppay")), 6)
         Assert.Equal(1950.0, CDbl(m006("LastPpay")))
         ' Quality control: rate 0.9 of BASE_Inspection, overtime 300 * 0.9, ManualModifyPrice +50.
-        Dim m001 As DataRow = Row(stored, "CODE", "M001")
+        Dim m001 As DataRow = Expect.Row(stored, "CODE", "M001")
         Assert.Equal(270.0, CDbl(m001("OvertimeM")), 6)
         Assert.Equal(0.0, CDbl(m001("ForceBonus")))
         Assert.Equal(2500 + 270 + 100 + 50.0, CDbl(m001("Ppay")), 6)
         Assert.Equal(3970.0, CDbl(m001("LastPpay")))
         ' Sample section: a job change in February gives the second hire date.
-        Assert.Equal(New Date(2019, 2, 11), CDate(Row(stored, "CODE", "M002")("Hire_Date2")))
+        Assert.Equal(New Date(2019, 2, 11), CDate(Expect.Row(stored, "CODE", "M002")("Hire_Date2")))
     End Sub
 
     <Fact>
@@ -72,40 +68,32 @@ Public Class MonthlyTests
 
         Dim pay As DataTable = StandIn.Rows("select CODE,Bpaid,Dallowance,Ppay from MonthlySalaryOfCadres where DATE='201904'")
         ' M001: 3600 -> 3800; pay 3800 + 100 + 270; tax (4170 - 3500) * 3% = 20.1 replaces 14.1.
-        Assert.Equal(3800.0, CDbl(Row(pay, "CODE", "M001")("Bpaid")))
-        Assert.Equal(2080.0, CDbl(Row(pay, "CODE", "M001")("Dallowance")))
-        Assert.Equal(4170.0, CDbl(Row(pay, "CODE", "M001")("Ppay")))
-        Assert.Equal(2273.6, CDbl(Row(pay, "CODE", "M003")("Ppay")), 6)
+        Assert.Equal(3800.0, CDbl(Expect.Row(pay, "CODE", "M001")("Bpaid")))
+        Assert.Equal(2080.0, CDbl(Expect.Row(pay, "CODE", "M001")("Dallowance")))
+        Assert.Equal(4170.0, CDbl(Expect.Row(pay, "CODE", "M001")("Ppay")))
+        Assert.Equal(2273.6, CDbl(Expect.Row(pay, "CODE", "M003")("Ppay")), 6)
         Dim charge As DataTable = StandIn.Rows("select CODE,Tax,WTotal from PayCharge where Date='201904'")
-        Assert.Equal(20.1, CDbl(Row(charge, "CODE", "M001")("Tax")), 6)
-        Assert.Equal(320.1, CDbl(Row(charge, "CODE", "M001")("WTotal")), 6)
-        Assert.Equal(300.0, CDbl(Row(charge, "CODE", "M003")("WTotal")))
+        Assert.Equal(20.1, CDbl(Expect.Row(charge, "CODE", "M001")("Tax")), 6)
+        Assert.Equal(320.1, CDbl(Expect.Row(charge, "CODE", "M001")("WTotal")), 6)
+        Assert.Equal(300.0, CDbl(Expect.Row(charge, "CODE", "M003")("WTotal")))
     End Sub
 
     <Fact>
     Public Sub M4_appends_division_subtotals_to_the_department_summary()
         StartMonthly()
-        Dim view As DataTable = StandIn.Rows("select seq=0,DEPTCODE=max(m.DeptCode),m.DEPT,members=count(*),Fulldays=sum(m.Fulldays),Adays=sum(m.Adays),Arate=avg(m.Arate)," &
-            "Bpaid=sum(m.Bpaid),Bsalary=sum(m.Bsalary),Fbonus=sum(m.Fbonus),Dallowance=sum(m.Dallowance),Obonus=sum(m.Obonus),InspectionRate=avg(m.InspectionRate)," &
-            "OvertimeM=sum(m.OvertimeM),ForceBonus=sum(m.ForceBonus),Bonus=sum(m.Bonus),Ppay=sum(m.Ppay),Fcard=isnull(sum(c.Fcard),0),Fcolthes=isnull(sum(c.Fcolthes),0)," &
-            "Meals=isnull(sum(c.Meals),0),cabinet=isnull(sum(c.cabinet),0),CouplesRoom=isnull(sum(c.CouplesRoom),0),Absenteeism=isnull(sum(c.Absenteeism),0)," &
-            "Late=isnull(sum(c.Late),0),NAttendance=isnull(sum(c.NAttendance),0),Fine=isnull(sum(c.Fine),0),SocialSecurity=isnull(sum(c.SocialSecurity),0)," &
-            "Ginsurance=isnull(sum(c.Ginsurance),0),Ucard=isnull(sum(c.Ucard),0),Tax=isnull(sum(c.Tax),0),Borrowing=isnull(sum(c.Borrowing),0),Other=isnull(sum(c.Other),0)," &
-            "WTotal=isnull(sum(c.WTotal),0),Tpay=sum(m.Tpay),LastPpay=sum(m.LastPpay),m.DATE,Color=0 " &
-            "from MonthlySalaryOfCadres m left join PayCharge c on c.CODE=m.CODE and c.Date=m.DATE where m.DATE='201904' group by m.DEPT,m.DATE order by DEPTCODE")
-        Dim summary As DataTable = CMonthly.Trans部門月薪總和(view, "201904")
+        Dim summary As DataTable = CMonthly.Trans部門月薪總和(Monthly.Summary("201904"), "201904")
 
         ' 4 departments, then one row for each of the 6 divisions.
         Assert.Equal(10, summary.Rows.Count)
         Assert.Equal("1 2 6 8", String.Join(" ", summary.Rows.Cast(Of DataRow)().Take(4).Select(Function(r) r("seq"))))
-        Dim admin As DataRow = Row(summary, "DEPT", "管理部合計")
+        Dim admin As DataRow = Expect.Row(summary, "DEPT", "管理部合計")
         Assert.Equal(3, CInt(admin("seq")))
         Assert.Equal(3, CInt(admin("members")))
         Assert.Equal(5520.0, CDbl(admin("Bpaid")))
         Assert.Equal(6023.6, CDbl(admin("Ppay")), 6)
         Assert.Equal(600.0, CDbl(admin("WTotal")))
         Assert.Equal(1, CInt(admin("Color")))
-        Dim quality As DataRow = Row(summary, "DEPT", "品管部合計")
+        Dim quality As DataRow = Expect.Row(summary, "DEPT", "品管部合計")
         Assert.Equal(9, CInt(quality("seq")))
         Assert.Equal(3970.0, CDbl(quality("Ppay")))
         Assert.Equal(14.1, CDbl(quality("Tax")), 6)

@@ -87,12 +87,7 @@ Public Class WorkersTests
     Public Sub W4_appends_the_section_totals_to_the_department_summary()
         StandIn.Start("ASO=workers_aso.sql", "XyHr=workers_xyhr.sql")
         RunW1()
-        Dim view As New DataTable()
-        Using adapter As New SqlClient.SqlDataAdapter(DeptView, Configuration.ConfigurationManager.ConnectionStrings("ASOConnectionString2").ConnectionString)
-            adapter.SelectCommand.Parameters.AddWithValue("@p0", M)
-            adapter.Fill(view)
-        End Using
-        Dim t As DataTable = CWorkers.Trans部門計件總和(view, M)
+        Dim t As DataTable = CWorkers.Trans部門計件總和(Workers.Summary(M), M)
         ' 6201, 6303, 6306, then 前置課, 針車一課, 針車二課 (no department: all 0), 針車課合計, 後整課.
         Assert.Equal({"針一組", "備料組", "打釘B組", "前置課", "針車一課", "0", "針車課合計", "後整課"}, t.Rows.Cast(Of DataRow)().Select(Function(r) r("DEPT").ToString))
         Assert.Equal({3, 1, 7, 2, 4, 0, 6, 8}, t.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("seq"))))
@@ -147,16 +142,4 @@ Public Class WorkersTests
         Assert.Equal(2000.0, CWorkers.C計算應發調整金額計薪("X2", 50, 0, 2, 30, 20, 100, 2000, 3000, 2600, 400, 1, edits, sys))
         Assert.Equal(3000.0, CWorkers.C特別處理差額計算補上計薪("X2", 3180, 3000, edits, sys))
     End Sub
-
-    ' The page's per-department summary of the stored month, as in example/Workers.vb.
-    Private Const DeptView As String = "select p.DeptCode,p.DEPT,seq=0,members=count(*),Fulldays=sum(p.Fulldays),Adays=sum(p.Adays),Arate=sum(p.Arate)," &
-        "Fbonus=sum(p.Fbonus),TCinvestment=sum(p.TCinvestment),TCinvestmentSupport=sum(p.TCinvestmentSupport),SSubsidies=sum(p.SSubsidies),PTIME=sum(p.PTIME)," &
-        "AOvalue=sum(p.AOvalue),RateReached=sum(p.RateReached),complement=sum(p.complement),HighestOvertime=sum(p.HighestOvertime),Smoney=sum(p.Smoney)," &
-        "Fcard=sum(isnull(c.Fcard,0)),Fcolthes=sum(isnull(c.Fcolthes,0)),Meals=sum(isnull(c.Meals,0)),cabinet=sum(isnull(c.cabinet,0)),CouplesRoom=sum(isnull(c.CouplesRoom,0))," &
-        "Absenteeism=sum(isnull(c.Absenteeism,0)),Late=sum(isnull(c.Late,0)),NAttendance=sum(isnull(c.NAttendance,0)),Fine=sum(isnull(c.Fine,0))," &
-        "SocialSecurity=sum(isnull(c.SocialSecurity,0)),Ginsurance=sum(isnull(c.Ginsurance,0)),Ucard=sum(isnull(c.Ucard,0)),Tax=sum(isnull(c.Tax,0))," &
-        "Borrowing=sum(isnull(c.Borrowing,0)),Other=sum(isnull(c.Other,0)),WTotal=sum(isnull(c.WTotal,0)),Tpay=sum(p.Smoney-isnull(c.WTotal,0))," &
-        "LastPpay=sum(p.LastPpay),EDITsys=sum(isnull(s.SysAdJust,0)),EDITH=sum(isnull(m.EditH,0)),DATE=p.Date,Color=0 " &
-        "from PieceRateWorkers p left join PayCharge c on c.CODE=p.CODE and c.Date=p.Date left join ManualModifyPrice m on m.code=p.CODE and m.date=p.Date " &
-        "left join SysAdjustment s on s.Code=p.CODE and s.Date=p.Date where p.Version=3 and p.Date=@p0 group by p.DeptCode,p.DEPT,p.Date order by p.DeptCode"
 End Class

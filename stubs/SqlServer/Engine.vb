@@ -547,21 +547,9 @@ Public Module Ddl
         Return r
     End Function
 
-    Private Function CloseOf(L As List(Of Tok), i As Integer) As Integer
-        Dim depth = 0
-        For k = i To L.Count - 1
-            If L(k).Kind = TK.LP Then depth += 1
-            If L(k).Kind = TK.RP Then
-                depth -= 1
-                If depth = 0 Then Return k
-            End If
-        Next
-        Return L.Count - 1
-    End Function
-
     Private Function NameList(L As List(Of Tok), lp As Integer) As List(Of String)
         Dim r As New List(Of String)
-        For k = lp + 1 To CloseOf(L, lp) - 1
+        For k = lp + 1 To Rewriter.MatchClose(L, lp) - 1
             If (L(k).Kind = TK.Word OrElse L(k).Kind = TK.QId) AndAlso Not L(k).IsWord("ASC", "DESC") Then r.Add(L(k).Text)
         Next
         Return r
@@ -601,7 +589,7 @@ Public Module Ddl
         Dim baseName = def(1).Text.ToUpperInvariant()
         Dim k = 2, args = ""
         If k < def.Count AndAlso def(k).Kind = TK.LP Then
-            Dim c = CloseOf(def, k)
+            Dim c = Rewriter.MatchClose(def, k)
             args = String.Concat(def.GetRange(k, c - k + 1).Select(Function(t) t.Text))
             k = c + 1
         End If
@@ -612,7 +600,7 @@ Public Module Ddl
             Dim t = def(k)
             If t.IsWord("IDENTITY") Then
                 identity = True
-                If k + 1 < def.Count AndAlso def(k + 1).Kind = TK.LP Then k = CloseOf(def, k + 1)
+                If k + 1 < def.Count AndAlso def(k + 1).Kind = TK.LP Then k = Rewriter.MatchClose(def, k + 1)
             ElseIf t.IsWord("NOT") AndAlso k + 1 < def.Count AndAlso def(k + 1).IsWord("NULL") Then
                 notNull = True : k += 1
             ElseIf t.IsWord("PRIMARY") Then
@@ -626,11 +614,11 @@ Public Module Ddl
             ElseIf t.IsWord("DEFAULT") Then
                 Dim s = k + 1, e = s
                 If e < def.Count AndAlso def(e).Kind = TK.LP Then
-                    e = CloseOf(def, e)
+                    e = Rewriter.MatchClose(def, e)
                 ElseIf e + 1 < def.Count AndAlso def(e).Kind = TK.Op AndAlso def(e + 1).Kind = TK.Num Then
                     e += 1
                 ElseIf e + 1 < def.Count AndAlso def(e).Kind = TK.Word AndAlso def(e + 1).Kind = TK.LP Then
-                    e = CloseOf(def, e + 1)
+                    e = Rewriter.MatchClose(def, e + 1)
                 End If
                 dflt = DefaultExpr(def.GetRange(s, e - s + 1))
                 k = e
@@ -639,7 +627,7 @@ Public Module Ddl
             ElseIf t.IsWord("REFERENCES", "CHECK") Then
                 Exit While
             ElseIf t.IsWord("WITH") AndAlso k + 1 < def.Count AndAlso def(k + 1).Kind = TK.LP Then
-                k = CloseOf(def, k + 1)
+                k = Rewriter.MatchClose(def, k + 1)
             End If
             k += 1
         End While
@@ -665,7 +653,7 @@ Public Module Ddl
         If lp < 0 Then Throw New TSqlException("CREATE TABLE without column list.")
         Dim nameToks = st.GetRange(2, lp - 2)
         Dim tableName = nameToks(nameToks.Count - 1).Text
-        Dim close = CloseOf(st, lp)
+        Dim close = Rewriter.MatchClose(st, lp)
         Dim defs = SplitTop(st.GetRange(lp + 1, close - lp - 1))
         Dim pkCols As List(Of String) = Nothing
         Dim uniques As New List(Of List(Of String))
@@ -716,7 +704,7 @@ Public Module Ddl
                 k += 1 : Continue While
             End If
             If (t.IsWord("WITH") OrElse t.IsWord("INCLUDE")) AndAlso k + 1 < st.Count AndAlso st(k + 1).Kind = TK.LP Then
-                k = CloseOf(st, k + 1) + 1 : Continue While
+                k = Rewriter.MatchClose(st, k + 1) + 1 : Continue While
             End If
             If t.IsWord("ON") AndAlso L.Any(Function(x) x.Kind = TK.RP) Then Exit While  ' ON [PRIMARY] filegroup
             L.Add(t)

@@ -115,7 +115,7 @@ Public Class Rewriter
 
     ' ---------- structure helpers ----------
 
-    Private Shared Function MatchClose(L As List(Of Tok), i As Integer) As Integer
+    Friend Shared Function MatchClose(L As List(Of Tok), i As Integer) As Integer
         Dim depth = 0
         For k = i To L.Count - 1
             If L(k).Kind = TK.LP Then depth += 1
