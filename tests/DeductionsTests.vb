@@ -1,17 +1,6 @@
-Imports System.Data.SqlClient
-
 Public Class DeductionsTests
     Private Shared Sub Start()
         StandIn.Start("ASO=deductions_aso.sql", "XyHr=deductions_xyhr.sql")
-    End Sub
-
-    Private Shared Sub Execute(ByVal sql As String)
-        Using conn As New SqlConnection(Configuration.ConfigurationManager.ConnectionStrings("ASOConnectionString2").ConnectionString)
-            conn.Open()
-            Using cmd As New SqlCommand(sql, conn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
     End Sub
 
     Private Const Deductions As String = "Fulldays,Adays,sdays,Arate,Fcard,Fcolthes,Meals,cabinet,CouplesRoom,Absenteeism,Late,NAttendance,Fine,SocialSecurity,Ginsurance,Ucard,Tax,Borrowing,Other,WTotal"
@@ -43,7 +32,7 @@ Public Class DeductionsTests
         Expect.Fields(Expect.Row(first, "CODE", "B001"), "Arate,Meals,CouplesRoom,Late,NAttendance,SocialSecurity,Tax,WTotal", 0.92, 48, 200, 60, 240, 300, 4.8, 854.8)
         Expect.Fields(Expect.Row(first, "CODE", "B002"), "Arate,NAttendance,Tax,WTotal", 0, 2500, 0, 2782)
 
-        Execute("INSERT INTO FactoryClothes (code, MONEY, date) VALUES ('B001', 50, '201905')")
+        StandIn.Execute("ASOConnectionString2", "INSERT INTO FactoryClothes (code, MONEY, date) VALUES ('B001', 50, '201905')")
         MakeSalary.InsertPayChargeForAll扣款(MakeSalary.TransTableV3扣款(payTable, "201905", 2, "自動"), "201905")
         Dim second As DataTable = StandIn.Rows("select * from PayCharge where date='201905'")
         Assert.Equal(2, second.Rows.Count)
@@ -68,7 +57,7 @@ Public Class DeductionsTests
     <Fact>
     Public Sub D3_recomputes_a_cadre_tax_and_total_after_a_manual_edit()
         Start()
-        Execute("INSERT INTO PayCharge (CODE, Fcard, Fcolthes, Meals, cabinet, CouplesRoom, Absenteeism, Late, NAttendance, Fine, SocialSecurity, Ginsurance, Ucard, Tax, Borrowing, Other, WTotal, Date) " &
+        StandIn.Execute("ASOConnectionString2", "INSERT INTO PayCharge (CODE, Fcard, Fcolthes, Meals, cabinet, CouplesRoom, Absenteeism, Late, NAttendance, Fine, SocialSecurity, Ginsurance, Ucard, Tax, Borrowing, Other, WTotal, Date) " &
                 "VALUES ('C001', 0, 0, 60, 0, 0, 0, 150, 0, 0, 350, 2, 0, 50, 500, 0, 1112, '201905')")
         MakeSalary.UpdateTaxForCardes稅金(MakeSalary.GetCadresMoney調整後("201905"), "201905")
 
@@ -79,7 +68,7 @@ Public Class DeductionsTests
     <Fact>
     Public Sub D4_deletes_one_month_only()
         Start()
-        Execute("INSERT INTO PayCharge (CODE, WTotal, Date) VALUES ('A001', 463, '201905')")
+        StandIn.Execute("ASOConnectionString2", "INSERT INTO PayCharge (CODE, WTotal, Date) VALUES ('A001', 463, '201905')")
         MakeSalary.Delete質料("PayCharge", "201905")
 
         Dim left As DataTable = StandIn.Rows("select Date from PayCharge")

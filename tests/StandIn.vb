@@ -54,6 +54,19 @@ Public Module StandIn
         server = Nothing
     End Sub
 
+    ' Runs a statement with values @p0, @p1, ... on the catalog of a setting, as input for a test.
+    Public Sub Execute(ByVal connection As String, ByVal sql As String, ParamArray values() As Object)
+        Using conn As New SqlConnection(Configuration.ConfigurationManager.ConnectionStrings(connection).ConnectionString)
+            conn.Open()
+            Using cmd As New SqlCommand(sql, conn)
+                For i As Integer = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, values(i))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
     ' Rows of a query on ASO (or the catalog given), for checking what a job stored.
     Public Function Rows(ByVal sql As String, Optional ByVal connection As String = "ASOConnectionString2") As DataTable
         Dim table As New DataTable()
