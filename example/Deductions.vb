@@ -1,29 +1,28 @@
 ' Commands of the Deductions jobs.
 Public Module Deductions
-    Private ReadOnly ASO As String = Configuration.ConfigurationManager.ConnectionStrings("ASOConnectionString2").ConnectionString
 
     Public Function Run(ByVal command As String, ByVal args() As String) As Boolean
         Select Case command
             Case "D1" ' month, pay table (PieceRateWorkers|MonthlySalaryOfCadres|CadresValuebonus), flag 1..4
                 Dim m As String = args(0)
-                Dim payTable As DataTable = Query(ASO, "select * from " & PayTableName(args(1)) & " where date=@p0" & If(args(1) = "PieceRateWorkers", " and version=3", ""), m)
+                Dim payTable As DataTable = Query(PayrollDataAccess.connstrASO, "select * from " & PayTableName(args(1)) & " where date=@p0" & If(args(1) = "PieceRateWorkers", " and version=3", ""), m)
                 Dim t As DataTable = MakeSalary.TransTableV3扣款(payTable, m, CInt(args(2)), "自動")
                 Print("TransTableV3扣款", t)
                 MakeSalary.InsertPayChargeForAll扣款(t, m)
-                Print("PayCharge", Query(ASO, "select * from PayCharge where date=@p0 order by CODE", m))
+                Print("PayCharge", Query(PayrollDataAccess.connstrASO, "select * from PayCharge where date=@p0 order by CODE", m))
             Case "D2" ' month
                 Dim t As DataTable = MakeSalary.GetSpecialCharge名單(args(0))
                 Print("GetSpecialCharge名單", t)
                 MakeSalary.InsertSpecialCharge特殊扣款(t, args(0))
-                Print("SpecialCharge", Query(ASO, "select * from SpecialCharge order by Date, code"))
+                Print("SpecialCharge", Query(PayrollDataAccess.connstrASO, "select * from SpecialCharge order by Date, code"))
             Case "D3" ' month
                 Dim t As DataTable = MakeSalary.GetCadresMoney調整後(args(0))
                 Print("GetCadresMoney調整後", t)
                 MakeSalary.UpdateTaxForCardes稅金(t, args(0))
-                Print("PayCharge", Query(ASO, "select CODE, Tax, WTotal, Date from PayCharge where date=@p0 order by CODE", args(0)))
+                Print("PayCharge", Query(PayrollDataAccess.connstrASO, "select CODE, Tax, WTotal, Date from PayCharge where date=@p0 order by CODE", args(0)))
             Case "D4" ' month, table
                 MakeSalary.Delete質料(PayTableName(args(1)), args(0))
-                Print(args(1), Query(ASO, "select Date, count(*) as n from " & PayTableName(args(1)) & " group by Date order by Date"))
+                Print(args(1), Query(PayrollDataAccess.connstrASO, "select Date, count(*) as n from " & PayTableName(args(1)) & " group by Date order by Date"))
             Case "D5" ' month, employee code, department name
                 Dim m As String = args(0)
                 Print("Find日期", MakeSalary.Find日期(m, MakeSalary.Get特殊扣款(m), "WTotal"))
@@ -32,7 +31,7 @@ Public Module Deductions
                 Print("GetBaseDataPayCharge", MakeSalary.GetBaseDataPayCharge(m))
             Case "A1" ' month, rate, cadres' rate
                 Dim m As String = args(0)
-                Dim view As DataTable = Query(ASO, "select DeptCode, DEPT, CODE, NAME, Job_type=JOB_TYPE, Arate, Smoney, lastPpay=LastPpay from PieceRateWorkers where date=@p0 and version=2 " &
+                Dim view As DataTable = Query(PayrollDataAccess.connstrASO, "select DeptCode, DEPT, CODE, NAME, Job_type=JOB_TYPE, Arate, Smoney, lastPpay=LastPpay from PieceRateWorkers where date=@p0 and version=2 " &
                                               "union all select DeptCode, DEPT, CODE, NAME, JOB_TYPE, Arate, Smoney, LastPpay from CadresValuebonus where DATE=@p0 order by CODE", m)
                 view.Columns.Add("State")
                 For Each name As String In {"Adjust", "SysAdJust", "HandRate", "ASmoney", "FullDayAverage", "StandardAverage"}

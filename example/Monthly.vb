@@ -1,15 +1,14 @@
 ' Commands of the Monthly jobs (M1 to M4).
 Public Module Monthly
-    Private ReadOnly ASO As String = Configuration.ConfigurationManager.ConnectionStrings("ASOConnectionString2").ConnectionString
 
     ' The stored month as a page's grid reads it.
     Private Sub PrintStored(ByVal month As String)
-        Print("MonthlySalaryOfCadres " & month, Query(ASO, "select CODE,DeptCode,Job_TypeCode,Fulldays,Adays,sdays,Arate,Bpaid,Bsalary,Fbonus,Dallowance,InspectionRate,OvertimeM,ForceBonus,Ppay,LastPpay from MonthlySalaryOfCadres where DATE=@p0 order by CODE", month))
+        Print("MonthlySalaryOfCadres " & month, Query(PayrollDataAccess.connstrASO, "select CODE,DeptCode,Job_TypeCode,Fulldays,Adays,sdays,Arate,Bpaid,Bsalary,Fbonus,Dallowance,InspectionRate,OvertimeM,ForceBonus,Ppay,LastPpay from MonthlySalaryOfCadres where DATE=@p0 order by CODE", month))
     End Sub
 
     ' The page's per-department summary of the stored month, with its deductions (PayCharge).
     Public Function Summary(ByVal m As String) As DataTable
-        Return Query(ASO, "select seq=0,DEPTCODE=max(m.DeptCode),m.DEPT,members=count(*),Fulldays=sum(m.Fulldays),Adays=sum(m.Adays),Arate=avg(m.Arate)," &
+        Return Query(PayrollDataAccess.connstrASO, "select seq=0,DEPTCODE=max(m.DeptCode),m.DEPT,members=count(*),Fulldays=sum(m.Fulldays),Adays=sum(m.Adays),Arate=avg(m.Arate)," &
             "Bpaid=sum(m.Bpaid),Bsalary=sum(m.Bsalary),Fbonus=sum(m.Fbonus),Dallowance=sum(m.Dallowance),Obonus=sum(m.Obonus),InspectionRate=avg(m.InspectionRate)," &
             "OvertimeM=sum(m.OvertimeM),ForceBonus=sum(m.ForceBonus),Bonus=sum(m.Bonus),Ppay=sum(m.Ppay),Fcard=isnull(sum(c.Fcard),0),Fcolthes=isnull(sum(c.Fcolthes),0)," &
             "Meals=isnull(sum(c.Meals),0),cabinet=isnull(sum(c.cabinet),0),CouplesRoom=isnull(sum(c.CouplesRoom),0),Absenteeism=isnull(sum(c.Absenteeism),0)," &
@@ -39,7 +38,7 @@ Public Module Monthly
                 CMonthly.SetUpdateMonthlyWork(t)
                 Print("GetBpaidWorkTable定薪", t)
                 PrintStored(args(0))
-                Print("PayCharge " & args(0), Query(ASO, "select CODE,Tax,WTotal from PayCharge where Date=@p0 order by CODE", args(0)))
+                Print("PayCharge " & args(0), Query(PayrollDataAccess.connstrASO, "select CODE,Tax,WTotal from PayCharge where Date=@p0 order by CODE", args(0)))
             Case "M4" ' M4 <month>
                 Print("Trans部門月薪總和", CMonthly.Trans部門月薪總和(Summary(args(0)), args(0)))
             Case Else
