@@ -91,14 +91,7 @@ Public Class Rewriter
 
     Private Sub HintItemKinds()
         If T.Count < 2 OrElse Not T(0).IsWord("SELECT") Then Return
-        Dim j = If(T(1).IsWord("DISTINCT", "ALL"), 2, 1)
-        Dim depth = 0, k = j
-        While k < T.Count
-            If T(k).Kind = TK.LP Then depth += 1
-            If T(k).Kind = TK.RP Then depth -= 1
-            If depth = 0 AndAlso T(k).IsWord("FROM", "INTO", "WHERE", "GROUP", "ORDER", "HAVING", "UNION", "EXCEPT", "INTERSECT", "LIMIT") Then Exit While
-            k += 1
-        End While
+        Dim j = SelectListStart(0), k = SelectListEnd(j)
         Dim kinds As New List(Of VK)
         For Each it In SplitItems(T, j, k - 1)
             Dim e = it.E
@@ -299,12 +292,34 @@ Public Class Rewriter
         End While
     End Sub
 
+    ''' <summary>The first token after SELECT (T(i)) and its DISTINCT or ALL.</summary>
+    Private Function SelectListStart(i As Integer) As Integer
+        Return If(i + 1 < T.Count AndAlso T(i + 1).IsWord("DISTINCT", "ALL"), i + 2, i + 1)
+    End Function
+
+    ''' <summary>The token after the select list that starts at j: its clause keyword, the closing parenthesis of its subquery, or the end.</summary>
+    Private Function SelectListEnd(j As Integer) As Integer
+        Dim depth = 0, k = j
+        While k < T.Count
+            Dim cu = T(k)
+            If cu.Kind = TK.LP Then
+                depth += 1
+            ElseIf cu.Kind = TK.RP Then
+                If depth = 0 Then Exit While
+                depth -= 1
+            ElseIf depth = 0 AndAlso cu.IsWord("FROM", "INTO", "WHERE", "GROUP", "ORDER", "HAVING", "UNION", "EXCEPT", "INTERSECT", "LIMIT", "OPTION") Then
+                Exit While
+            End If
+            k += 1
+        End While
+        Return k
+    End Function
+
     ''' <summary>SELECT [DISTINCT] TOP n ... to SELECT [DISTINCT] ... LIMIT n.</summary>
     Private Sub FixTop()
         For i = T.Count - 1 To 0 Step -1
             If Not T(i).IsWord("SELECT") Then Continue For
-            Dim j = i + 1
-            If j < T.Count AndAlso T(j).IsWord("DISTINCT", "ALL") Then j += 1
+            Dim j = SelectListStart(i)
             If j + 1 >= T.Count OrElse Not T(j).IsWord("TOP") Then Continue For
             Dim endTop = If(T(j + 1).Kind = TK.LP, MatchClose(j + 1), j + 1)
             Dim n = T.GetRange(j + 1, endTop - j)
@@ -328,21 +343,7 @@ Public Class Rewriter
     Private Sub FixSelectAliases()
         For i = T.Count - 1 To 0 Step -1
             If Not T(i).IsWord("SELECT") Then Continue For
-            Dim j = i + 1
-            If j < T.Count AndAlso T(j).IsWord("DISTINCT", "ALL") Then j += 1
-            Dim depth = 0, k = j
-            While k < T.Count
-                Dim cu = T(k)
-                If cu.Kind = TK.LP Then
-                    depth += 1
-                ElseIf cu.Kind = TK.RP Then
-                    If depth = 0 Then Exit While
-                    depth -= 1
-                ElseIf depth = 0 AndAlso cu.IsWord("FROM", "INTO", "WHERE", "GROUP", "ORDER", "HAVING", "UNION", "EXCEPT", "INTERSECT", "LIMIT", "OPTION") Then
-                    Exit While
-                End If
-                k += 1
-            End While
+            Dim j = SelectListStart(i), k = SelectListEnd(j)
             If k <= j Then Continue For
             Dim items = SplitItems(T, j, k - 1)
             For idx = items.Count - 1 To 0 Step -1
