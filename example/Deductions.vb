@@ -31,8 +31,9 @@ Public Module Deductions
                 Print("GetBaseDataPayCharge", MakeSalary.GetBaseDataPayCharge(m))
             Case "A1" ' month, rate, cadres' rate
                 Dim m As String = args(0)
+                ' Of the cadres, only the 組長 of the sewing departments: the function adjusts no others.
                 Dim view As DataTable = Query(PayrollDataAccess.connstrASO, "select DeptCode, DEPT, CODE, NAME, Job_type=JOB_TYPE, Arate, Smoney, lastPpay=LastPpay from PieceRateWorkers where date=@p0 and version=2 " &
-                                              "union all select DeptCode, DEPT, CODE, NAME, JOB_TYPE, Arate, Smoney, LastPpay from CadresValuebonus where DATE=@p0 order by CODE", m)
+                                              "union all select DeptCode, DEPT, CODE, NAME, JOB_TYPE, Arate, Smoney, LastPpay from CadresValuebonus where DATE=@p0 and JOB_TYPE like @p1 and DeptCode in " & PayrollDataAccess.TmpStr針車部門名稱 & " order by CODE", m, "%組長%")
                 view.Columns.Add("State")
                 For Each name As String In {"Adjust", "SysAdJust", "HandRate", "ASmoney", "FullDayAverage", "StandardAverage"}
                     view.Columns.Add(name, GetType(Double))

@@ -150,7 +150,7 @@ Public Class CCadres
         If Tmp特別加班 > 0 Then
 
             Tmp封頂加班 = Math.Max((Tmp出勤天數 - Tmp特別加班) / Tmp當月天數, 0)
-            Tmptable本月排假資料每人統計 = ((Tmp每天的加班薪) + (50 * (Math.Max(Tmp出勤天數 - Tmp特別加班 - Tmp應出勤天數, 0)))) * (IIf(Tmp封頂加班 > 1, 1, Tmp出勤率)) * (IIf(Tmp達成率 > 1, 1, Tmp達成率))
+            Tmptable本月排假資料每人統計 = ((Tmp每天的加班薪) + (50 * (Math.Max(Tmp出勤天數 - Tmp特別加班 - Tmp應出勤天數, 0)))) * (IIf(Tmp封頂加班 > 1, 1, Tmp封頂加班)) * (IIf(Tmp達成率 > 1, 1, Tmp達成率))
         Else
             Tmptable本月排假資料每人統計 = ((Tmp每天的加班薪) + (50 * (Math.Max(Tmp出勤天數 - Tmp應出勤天數, 0)))) * (IIf(Tmp出勤率 > 1, 1, Tmp出勤率)) * (IIf(Tmp達成率 > 1, 1, Tmp達成率))
         End If
@@ -204,7 +204,7 @@ Public Class CCadres
         Dv = DirectCast(ds.Select(New DataSourceSelectArguments), DataView)
         If Dv.Count > 0 Then
             ' Only the first row is used, and a blank MONEY counts as 0.
-            Return CInt(IIf(Trim(Dv.Item(0).Item("MONEY").ToString) = "", 0, Trim(Dv.Item(0).Item("MONEY"))))
+            Return CInt(IIf(Trim(Dv.Item(0).Item("MONEY").ToString) = "", 0, Trim(Dv.Item(0).Item("MONEY").ToString)))
         Else
             Return 0
         End If

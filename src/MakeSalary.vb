@@ -343,7 +343,7 @@ Public Class MakeSalary
         End If
     End Function
     Public Shared Function GetAllSalaryInASO(TmpDate As String) As DataTable
-        Dim sql As New SqlDataSource(connstrASO, "select CODE,Smoney as money,Fbonus from PieceRateWorkers where Date = @TmpDate and version=3 union select CODE,Ppay as money,Fbonus from MonthlySalaryOfCadres where Date = @TmpDate  union select c.CODE,c.Smoney+m.EditH as money,c.Fbonus from CadresValuebonus as c left join ManualModifyPrice as m on c.CODE=m.CODE and c.DATE=m.DATE where c.date=@TmpDate")
+        Dim sql As New SqlDataSource(connstrASO, "select CODE,Smoney as money,Fbonus from PieceRateWorkers where Date = @TmpDate and version=3 union select CODE,Ppay as money,Fbonus from MonthlySalaryOfCadres where Date = @TmpDate  union select c.CODE,c.Smoney+isnull(m.EditH,0) as money,c.Fbonus from CadresValuebonus as c left join ManualModifyPrice as m on c.CODE=m.CODE and c.DATE=m.DATE where c.date=@TmpDate")
         AddSelectParameter(sql, "TmpDate", TmpDate)
         Dim dv As DataView = sql.Select(New DataSourceSelectArguments())
         Return dv.ToTable("test", True, "CODE", "money", "Fbonus")

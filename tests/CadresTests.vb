@@ -39,7 +39,8 @@ Public Class CadresTests
         Assert.Equal(New Date(2019, 2, 1), CDate(Expect.Row(t, "CODE", "C04")("Hire_Date2")))
         ' C02 (type 3, value rate 100000 / 97000), C03 (type 1), C05 (hired 1 Jan: bonus 50).
         Expect.Fields(Expect.Row(t, "CODE", "C02"), "Smembers,RateSValue,RateValuebonus,Smoney", 0, 1.0309, 515.45, 3741.125)
-        Expect.Fields(Expect.Row(t, "CODE", "C03"), "NOMembers,MembersRatebonus,HighestOvertime,Smoney", 3, 40, 400, 3433.04)
+        ' C03's self-expectation is blank (NULL): it counts as 0.
+        Expect.Fields(Expect.Row(t, "CODE", "C03"), "SelfEx,NOMembers,MembersRatebonus,HighestOvertime,Smoney", 0, 3, 40, 400, 3433.04)
         Expect.Fields(Expect.Row(t, "CODE", "C05"), "Fbonus,HighestOvertime,Smoney", 50, 350, 3136.68)
     End Sub
 
@@ -104,7 +105,9 @@ Public Class CadresTests
         Assert.Equal(500, CCadres.GetTmp幹部封頂加班費("C03", M, "62008", spec, 30, 26, 1.1538, 1.5), 4)
         Assert.Equal(300 * 0.9 * 0.8, CCadres.GetTmp幹部封頂加班費("C03", M, "62008", spec, 24, 26, 0.9, 0.8), 4)
         ' C05 worked 2 special (holiday) days: they are taken out of the days over 26, and with
-        ' (30 - 2) / 26 above 1 the attendance rate counts as 1.
+        ' (30 - 2) / 26 above 1 that rate counts as 1.
         Assert.Equal(400, CCadres.GetTmp幹部封頂加班費("C05", M, "62008", spec, 30, 26, 1.1538, 1.2), 4)
+        ' With 27 days, (27 - 2) / 26 is below 1 and multiplies in place of the attendance rate.
+        Assert.Equal(300 * 25 / 26 * 0.9, CCadres.GetTmp幹部封頂加班費("C05", M, "62008", spec, 27, 25, 27 / 26, 0.9), 4)
     End Sub
 End Class

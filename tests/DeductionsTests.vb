@@ -43,6 +43,18 @@ Public Class DeductionsTests
     End Sub
 
     <Fact>
+    Public Sub D1_flag_4_taxes_the_cadres_pay_with_and_without_a_manual_edit()
+        Start()
+        Dim payTable As DataTable = StandIn.Rows("select * from CadresValuebonus where date='201905'")
+        MakeSalary.InsertPayChargeForAll扣款(MakeSalary.TransTableV3扣款(payTable, "201905", 4, "自動"), "201905")
+
+        Dim stored As DataTable = StandIn.Rows("select * from PayCharge where date='201905'")
+        ' C001: 6000 - 1500 edited, (4500 - 3500) x 3%; C003 has no edit: (4100 - 3500) x 3%.
+        Expect.Fields(Expect.Row(stored, "CODE", "C001"), "Tax", 30)
+        Expect.Fields(Expect.Row(stored, "CODE", "C003"), "Tax", 18)
+    End Sub
+
+    <Fact>
     Public Sub D2_carries_social_security_of_people_without_pay_into_next_month()
         Start()
         MakeSalary.InsertSpecialCharge特殊扣款(MakeSalary.GetSpecialCharge名單("201905"), "201905")
@@ -92,8 +104,9 @@ Public Class DeductionsTests
     <Fact>
     Public Sub A1_fills_the_adjustments_and_stores_them_for_CWorkers()
         Start()
+        ' As the page: of the cadres, the 組長 of the sewing departments only (C003, 課長, is left out).
         Dim view As DataTable = StandIn.Rows("select DeptCode, DEPT, CODE, NAME, Job_type=JOB_TYPE, Arate, Smoney, lastPpay=LastPpay from PieceRateWorkers where date='201905' and version=2 " &
-                                             "union all select DeptCode, DEPT, CODE, NAME, JOB_TYPE, Arate, Smoney, LastPpay from CadresValuebonus where DATE='201905'")
+                                             "union all select DeptCode, DEPT, CODE, NAME, JOB_TYPE, Arate, Smoney, LastPpay from CadresValuebonus where DATE='201905' and JOB_TYPE like '%組長%' and DeptCode in " & PayrollDataAccess.TmpStr針車部門名稱)
         view.Columns.Add("State")
         For Each name As String In {"Adjust", "SysAdJust", "HandRate", "ASmoney", "FullDayAverage", "StandardAverage"}
             view.Columns.Add(name, GetType(Double))

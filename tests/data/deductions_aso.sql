@@ -7,6 +7,7 @@ INSERT INTO PieceRateWorkers (Version, DeptCode, DEPT, NAME, CODE, Job_TypeCode,
 INSERT INTO MonthlySalaryOfCadres (DeptCode, DEPT, NAME, CODE, Job_TypeCode, JOB_TYPE, Hire_Date1, Hire_Date2, PayType, Arate, Bpaid, Fbonus, Ppay, LastPpay, DATE) VALUES ('6101', '管理課', '張三', 'B001', '7001', '文員', '2016-05-01', '2016-05-01', '月薪', 0.92, 3000, 200, 3900, 3800, '201905')
 INSERT INTO MonthlySalaryOfCadres (DeptCode, DEPT, NAME, CODE, Job_TypeCode, JOB_TYPE, Hire_Date1, Hire_Date2, PayType, Arate, Bpaid, Fbonus, Ppay, LastPpay, DATE) VALUES ('6101', '管理課', '周七', 'B002', '7001', '文員', '2019-04-20', '2019-04-20', '月薪', 0, 2500, 0, 0, 0, '201905')
 INSERT INTO CadresValuebonus (DeptCode, DEPT, NAME, CODE, Job_TypeCode, JOB_TYPE, Hire_Date1, Hire_Date2, PayType, Arate, Fbonus, Smoney, LastPpay, DATE) VALUES ('6201', '針車一組', '陳四', 'C001', '62008', '組長', '2017-01-01', '2017-01-01', '月薪', 1, 0, 6000, 5800, '201905')
+INSERT INTO CadresValuebonus (DeptCode, DEPT, NAME, CODE, Job_TypeCode, JOB_TYPE, Hire_Date1, Hire_Date2, PayType, Arate, Fbonus, Smoney, LastPpay, DATE) VALUES ('6300', '課辦', '鄭九', 'C003', '6301', '課長', '2015-01-01', '2015-01-01', '月薪', 1, 0, 4100, 4000, '201905')
 INSERT INTO ManualModifyPrice (code, name, EditH, date) VALUES ('C001', '陳四', -1500, '201905')
 INSERT INTO CadresValuebonusSpec (JOB_CODE, JOB_TYPE, JOB_TYPE_Ex, CalculateType, Date) VALUES ('62008', '組長', 6500, 1, '201905')
 INSERT INTO BasePaid (code, name, MONEY, Bsalary, Dallowance, Fbonus, date) VALUES ('B001', '張三', 3000, 2500, 300, 200, '201905')
