@@ -395,6 +395,9 @@ Public Class CMonthly
                 End If
             Next
         Next
+        If Tmp月薪手工人員對應的部門人數.Rows.Count = 0 Then
+            Return 0
+        End If
         FindTmp計薪手工部門達成率月薪 = IIf(TmpNumberAll / Tmp月薪手工人員對應的部門人數.Rows.Count > 1, 1, TmpNumberAll / Tmp月薪手工人員對應的部門人數.Rows.Count)
     End Function
 
@@ -623,6 +626,7 @@ Public Class CMonthly
 
             MonthlySalaryOfCadresDataTable1.Rows.Add(MonthlySalaryOfCadresDataTable1.NewRow())
             strJOB_TYPE = PayrollDataAccess.GetJobTypeCode(TmpTableX.Rows(I).Item("CODE"), TmpTableX.Rows(I).Item("TYPECODE"), YearMonth)
+            MonthlySalaryOfCadresDataTable1.Rows(I).Item("Job_TypeCode") = strJOB_TYPE
             MonthlySalaryOfCadresDataTable1.Rows(I).Item("DEPT") = PayrollDataAccess.Get當月部門LongData(TmpTableX.Rows(I).Item("CODE"), TmpTableX.Rows(I).Item("Dept"), YearMonth)
             MonthlySalaryOfCadresDataTable1.Rows(I).Item("NAME") = TmpTableX.Rows(I).Item("NAME")
             MonthlySalaryOfCadresDataTable1.Rows(I).Item("CODE") = TmpTableX.Rows(I).Item("CODE")
@@ -672,12 +676,14 @@ Public Class CMonthly
             TmpDatatable = TmpTable
             For I = 0 To TmpDatatable.Rows.Count - 1
                 If PayrollDataAccess.FindCreated(TmpDatatable.Rows(I).Item("CODE").ToString, "MonthlySalaryOfCadres", TmpDate) = 0 And TmpDatatable.Rows(I).Item("CODE").ToString <> "" Then
-                    tmpInsertstr = "insert into MonthlySalaryOfCadres(DEPT,NAME,CODE,JOB_TYPE,Hire_Date1,Hire_Date2,PayType,Fulldays,Adays,sdays,Arate,Bpaid,Bsalary,Fbonus,Dallowance,Obonus,InspectionRate,OvertimeM,ForceBonus,Bonus,Ppay,LastPpay,Tpay,DATE,CreateTime) values(@DEPT,@NAME,@CODE,@JOB_TYPE,@Hire_Date1,@Hire_Date2,@PayType,@Fulldays,@Adays,@sdays,@Arate,@Bpaid,@Bsalary,@Fbonus,@Dallowance,@Obonus,@InspectionRate,@OvertimeM,@ForceBonus,@Bonus,@Ppay,@LastPpay,@Tpay,@DATE,@CreateTime)"
+                    tmpInsertstr = "insert into MonthlySalaryOfCadres(DeptCode,DEPT,NAME,CODE,Job_TypeCode,JOB_TYPE,Hire_Date1,Hire_Date2,PayType,Fulldays,Adays,sdays,Arate,Bpaid,Bsalary,Fbonus,Dallowance,Obonus,InspectionRate,OvertimeM,ForceBonus,Bonus,Ppay,LastPpay,Tpay,DATE,CreateTime) values(@DeptCode,@DEPT,@NAME,@CODE,@Job_TypeCode,@JOB_TYPE,@Hire_Date1,@Hire_Date2,@PayType,@Fulldays,@Adays,@sdays,@Arate,@Bpaid,@Bsalary,@Fbonus,@Dallowance,@Obonus,@InspectionRate,@OvertimeM,@ForceBonus,@Bonus,@Ppay,@LastPpay,@Tpay,@DATE,@CreateTime)"
                     If TmpDatatable.Rows(I).Item("CODE").ToString <> "" Then
                         ExecuteMonthlyCommand(tmpInsertstr, _
+                            New SqlParameter("@DeptCode", TmpDatatable.Rows(I).Item("DeptCode").ToString), _
                             New SqlParameter("@DEPT", TmpDatatable.Rows(I).Item("DEPT").ToString), _
                             New SqlParameter("@NAME", TmpDatatable.Rows(I).Item("NAME").ToString), _
                             New SqlParameter("@CODE", TmpDatatable.Rows(I).Item("CODE").ToString), _
+                            New SqlParameter("@Job_TypeCode", TmpDatatable.Rows(I).Item("Job_TypeCode").ToString), _
                             New SqlParameter("@JOB_TYPE", TmpDatatable.Rows(I).Item("JOB_TYPE").ToString), _
                             New SqlParameter("@Hire_Date1", TransDate月薪(TmpDatatable.Rows(I).Item("Hire_Date1"))), _
                             New SqlParameter("@Hire_Date2", TransDate月薪(PayrollDataAccess.GetHire_Date2Data(TmpDatatable.Rows(I).Item("CODE"), TmpDatatable.Rows(I).Item("Hire_Date1"), TmpDate))), _
@@ -896,13 +902,20 @@ Public Class CMonthly
         For I = 0 To TmpTable定薪.Rows.Count - 1
             If CheckBpaidWork(TmpTable定薪.Rows(I).Item("Code").ToString.Trim, TmpTable定薪.Rows(I).Item("Bpaid"), TmpTable定薪.Rows(I).Item("Date").ToString.Trim) = 0 Then
 
-                Dim strsql As String = "Update MonthlySalaryOfCadres set Bpaid = " & TmpTable定薪.Rows(I).Item("Bpaid") & ",Dallowance =" & TmpTable定薪.Rows(I).Item("Bpaid") & "-" & TmpTable定薪.Rows(I).Item("Bsalary") & ",Ppay = " & TmpTable定薪.Rows(I).Item("Bpaid") & " + Fbonus + OvertimeM + ForceBonus where code='" & TmpTable定薪.Rows(I).Item("Code").ToString.Trim & "' and date='" & TmpTable定薪.Rows(I).Item("Date").ToString.Trim & "'"
-                PayrollDataAccess.SETValuesUpdate(strsql)
+                Dim strsql As String = "Update MonthlySalaryOfCadres set Bpaid = @Bpaid,Dallowance = @Bpaid - @Bsalary,Ppay = @Bpaid + Fbonus + OvertimeM + ForceBonus where code=@code and date=@date"
+                ExecuteMonthlyCommand(strsql, _
+                    New SqlParameter("@Bpaid", TmpTable定薪.Rows(I).Item("Bpaid")), _
+                    New SqlParameter("@Bsalary", TmpTable定薪.Rows(I).Item("Bsalary")), _
+                    New SqlParameter("@code", TmpTable定薪.Rows(I).Item("Code").ToString.Trim), _
+                    New SqlParameter("@date", TmpTable定薪.Rows(I).Item("Date").ToString.Trim))
 
                 Dim Tmptax As Double = MakeSalary.CTAX扣款(FindPpayMonthWork(TmpTable定薪.Rows(I).Item("Code").ToString.Trim, TmpTable定薪.Rows(I).Item("Date").ToString.Trim))
 
-                Dim strsql2 As String = "Update PayCharge set WTotal= WTotal+" & Tmptax & "- Tax , Tax = " & Tmptax & "  where code='" & TmpTable定薪.Rows(I).Item("Code").ToString.Trim & "' and date='" & TmpTable定薪.Rows(I).Item("Date").ToString.Trim & "'"
-                PayrollDataAccess.SETValuesUpdate(strsql2)
+                Dim strsql2 As String = "Update PayCharge set WTotal= WTotal+@Tax - Tax , Tax = @Tax  where code=@code and date=@date"
+                ExecuteMonthlyCommand(strsql2, _
+                    New SqlParameter("@Tax", Tmptax), _
+                    New SqlParameter("@code", TmpTable定薪.Rows(I).Item("Code").ToString.Trim), _
+                    New SqlParameter("@date", TmpTable定薪.Rows(I).Item("Date").ToString.Trim))
             End If
 
         Next

@@ -54,6 +54,8 @@ Public Class MonthlyTests
         Assert.Equal(1, stored.Rows.Count)
         Assert.Equal("M007", stored.Rows(0)("CODE"))
         Assert.Equal("管理部人事課", stored.Rows(0)("DEPT"))
+        Assert.Equal("1100", stored.Rows(0)("DeptCode"))
+        Assert.Equal("111", stored.Rows(0)("Job_TypeCode"))
         Assert.Equal(16.0, CDbl(stored.Rows(0)("Fulldays")))
         Assert.Equal(15.0, CDbl(stored.Rows(0)("Adays")))
         Assert.Equal(0.94, CDbl(stored.Rows(0)("Arate")), 6)
@@ -142,6 +144,10 @@ Public Class MonthlyTests
         Assert.Equal(0.7, rate("6005"), 6)   ' cutting quality: BASE_CropQuality
         Assert.Equal(0.85, rate("6004"), 6)  ' machine repair: score as stored
         Assert.Equal(0.0, rate("1100"))
+        ' a manual worker whose department has no piece-rate workers gets no rate, not 0 / 0
+        Dim clerk As New DataTable()
+        clerk.Columns.Add("DeptCode") : clerk.Rows.Add("1100")
+        Assert.Equal(0.0, CMonthly.CInspectionRate月薪(0, "A1", "1100", "06", 0.9, sample, scores, scores, scores, none, clerk, none, 0.7, machine))
     End Sub
 
     <Fact>
