@@ -602,7 +602,7 @@ Public Class CSeparationWage
         If Bsalary > 0 Then
             Return Bsalary
         Else
-            Bsalary = FindCreated定薪獨立新增(TmpCode, TmpTable定薪資料全勤, "Bsalary", PayrollDataAccess.TransLastDateNO(TmpDate, -1)) '如果沒有上個月有沒有
+            Bsalary = FindCreated定薪獨立新增(TmpCode, GetBasePaid定薪全勤(PayrollDataAccess.TransLastDate(TmpDate, -1)), "Bsalary", PayrollDataAccess.TransLastDate(TmpDate, -1)) '如果沒有上個月有沒有
             If Bsalary > 0 Then
                 Return Bsalary
             Else
@@ -645,6 +645,9 @@ Public Class CSeparationWage
                 End If
             Next
         Next
+        If datatable手工.Rows.Count = 0 Then
+            Return 0
+        End If
         TmpReachedRate = IIf(算的人數 / datatable手工.Rows.Count > 1, 1, 算的人數 / datatable手工.Rows.Count)
 
         Return TmpReachedRate
@@ -802,13 +805,15 @@ Public Class CSeparationWage
             Table.Rows(Index).Item("CouplesRoom") = GetCouplesRoom(TmpTableX.Rows(Index).Item("CODE"), YearMonth)
             Table.Rows(Index).Item("Absenteeism") = CAbsenteeism扣款(TmpType, TmpTableX.Rows(Index).Item("CODE"), Tmp遲到和礦工, TmpTableX, TmpTableX.Rows(Index).Item("Adays"), CInt(YearMonth.Substring(4, 2)) = Date.Now.Month)
             Table.Rows(Index).Item("Late") = CLate扣款(TmpTableX.Rows(Index).Item("CODE"), Tmp定新資料之全勤, Tmp遲到和礦工, TmpTableX, Index, PayrollDataAccess.GetPayDate(YearMonth), YearMonth)
-            Table.Rows(Index).Item("NAttendance") = IIf(1 - TmpTableX.Rows(Index).Item("Arate") > 0, IIf(TmpTableX.Rows(Index).Item("PayType") <> "計薪" And InStr(Tmp幹部工號名單, TmpTableX.Rows(Index).Item("CODE")) = 0, (1 - TmpTableX.Rows(Index).Item("Arate")) * CBpaid月薪(TmpTableX.Rows(Index).Item("CODE"), datatable月薪底標資料), 0), 0)
+            Table.Rows(Index).Item("NAttendance") = IIf(1 - TmpTableX.Rows(Index).Item("Arate") > 0, IIf(TmpTableX.Rows(Index).Item("PayType").ToString.Trim() <> "計件" And InStr(Tmp幹部工號名單 & ",", "," & TmpTableX.Rows(Index).Item("CODE").ToString.Trim() & ",") = 0, (1 - TmpTableX.Rows(Index).Item("Arate")) * CBpaid月薪(TmpTableX.Rows(Index).Item("CODE"), datatable月薪底標資料), 0), 0)
 
             Table.Rows(Index).Item("Fine") = GetFine(TmpTableX.Rows(Index).Item("CODE"), YearMonth)
             Table.Rows(Index).Item("SocialSecurity") = GetSocialSecurity(TmpTableX.Rows(Index).Item("CODE"), Tmp社保金額, YearMonth)
             Table.Rows(Index).Item("Ginsurance") = CGinsurance(TmpTableX.Rows(Index).Item("Hire_Date1"), Tmp是否為當月)
             Table.Rows(Index).Item("Ucard") = GetUcard(TmpTableX.Rows(Index).Item("CODE"), YearMonth)
-            Table.Rows(Index).Item("Tax") = CTAX扣款(TmpTableX)
+            Dim Tmp單筆資料 As DataTable = TmpTableX.Clone()
+            Tmp單筆資料.ImportRow(TmpTableX.Rows(Index))
+            Table.Rows(Index).Item("Tax") = CTAX扣款(Tmp單筆資料)
             Table.Rows(Index).Item("Borrowing") = BorrowPaid(TmpTableX.Rows(Index).Item("CODE"), YearMonth)
             Table.Rows(Index).Item("Other") = 0
             Table.Rows(Index).Item("WTotal") = Table.Rows(Index).Item("Fcard") + Table.Rows(Index).Item("Fcolthes") + Table.Rows(Index).Item("Meals") + Table.Rows(Index).Item("cabinet") + Table.Rows(Index).Item("CouplesRoom") + Table.Rows(Index).Item("Absenteeism") + Table.Rows(Index).Item("Late") + Table.Rows(Index).Item("NAttendance") + Table.Rows(Index).Item("Fine") + Table.Rows(Index).Item("SocialSecurity") + Table.Rows(Index).Item("Ginsurance") + Table.Rows(Index).Item("Ucard") + Table.Rows(Index).Item("Tax") + Table.Rows(Index).Item("Borrowing") + Table.Rows(Index).Item("Other")
@@ -964,13 +969,13 @@ Public Class CSeparationWage
             Ppay = Tmp薪資資料.Rows(0).Item("Smoney")
         End Try
         薪資 = Ppay - 3500
-        If 薪資 > 0 And 薪資 < 1500 Then
+        If 薪資 > 0 And 薪資 <= 1500 Then
             扣款 = 薪資 * 0.03
-        ElseIf 薪資 > 1500 And 薪資 < 4500 Then
+        ElseIf 薪資 > 1500 And 薪資 <= 4500 Then
             扣款 = 薪資 * 0.1 - 105
-        ElseIf 薪資 > 4500 And 薪資 < 9000 Then
+        ElseIf 薪資 > 4500 And 薪資 <= 9000 Then
             扣款 = 薪資 * 0.2 - 555
-        ElseIf 薪資 > 9000 And 薪資 < 35000 Then
+        ElseIf 薪資 > 9000 And 薪資 <= 35000 Then
             扣款 = 薪資 * 0.25 - 1005
         End If
         Return IIf(扣款 > 50, 50, 扣款)
@@ -1128,7 +1133,7 @@ Public Class CSeparationWage
                 Table.Rows(1).Item("JOB_TYPE") = TmpTable上月.Rows(0).Item("JOB_TYPE")
                 Table.Rows(1).Item("PayType") = TmpTable上月.Rows(0).Item("PayType")
                 Table.Rows(1).Item("Adays") = TmpTable上月.Rows(0).Item("Adays")
-                Table.Rows(1).Item("Fbonus") = GetFbonus(Table.Rows(1).Item("CODE"), YearMonth, Table.Rows(0).Item("PayType"))
+                Table.Rows(1).Item("Fbonus") = GetFbonus(Table.Rows(1).Item("CODE"), Table.Rows(1).Item("Date").ToString, Table.Rows(1).Item("PayType"))
                 Table.Rows(1).Item("TCinvestment") = TransSmoney上月(TmpTable上月, PayrollDataAccess.GetBasePaid(YearMonth), CDbl(TmpTable上月.Rows(0).Item("Arate")))
                 Table.Rows(1).Item("Bsalary") = 0  '沒人員
                 Table.Rows(1).Item("Dallowance") = 0
@@ -1176,7 +1181,7 @@ Public Class CSeparationWage
                 Table.Rows(1).Item("JOB_TYPE") = TmpTable上月.Rows(0).Item("JOB_TYPE")
                 Table.Rows(1).Item("PayType") = TmpTable上月.Rows(0).Item("PayType")
                 Table.Rows(1).Item("Adays") = TmpTable上月.Rows(0).Item("Adays")
-                Table.Rows(1).Item("Fbonus") = GetFbonus(Table.Rows(1).Item("CODE"), YearMonth, Table.Rows(0).Item("PayType"))
+                Table.Rows(1).Item("Fbonus") = GetFbonus(Table.Rows(1).Item("CODE"), Table.Rows(1).Item("Date").ToString, Table.Rows(1).Item("PayType"))
                 Table.Rows(1).Item("TCinvestment") = 0
                 Table.Rows(1).Item("Bsalary") = TmpTable上月.Rows(0).Item("Bsalary")
                 Table.Rows(1).Item("Dallowance") = TmpTable上月.Rows(0).Item("Dallowance")
@@ -1305,7 +1310,7 @@ Public Class CSeparationWage
         Dim Fbonus As Double
         For Index = 0 To DvPad.Count - 1
             If DvPad.Item(Index)("Code").ToString.Trim() = Code.Trim() Then
-                Fbonus = DvPad.Item(Index)("Fbonus").ToString.Trim()
+                Fbonus = IIf(DvPad.Item(Index)("Fbonus").ToString.Trim() = "", 0, DvPad.Item(Index)("Fbonus").ToString.Trim())
             End If
         Next
         Return Fbonus

@@ -136,6 +136,10 @@ Public Class DeductionsTests
         Assert.Equal(15.0, MakeSalary.CTAX扣款(4000), 6)
         Assert.Equal(50.0, MakeSalary.CTAX扣款(5050), 6)
         Assert.Equal(50.0, MakeSalary.CTAX扣款(9000), 6)
+        ' a leaver's tax, from the row's Ppay, keeps 5000 (1500 over) in the first bracket
+        Dim leaver As New DataTable()
+        leaver.Columns.Add("Ppay", GetType(Double)) : leaver.Rows.Add(5000)
+        Assert.Equal(45.0, CSeparationWage.CTAX扣款(leaver), 6)
     End Sub
 
     <Fact>

@@ -60,9 +60,12 @@ Public Class LeaversTests
         ' meals 24 + locker 6 + couples' room 40 + 1 late 12 + absence 1200 + social security 90
         Assert.Equal(1372, Value(merged, 0, "WTotal"))
         Assert.Equal(1148, Value(merged, 0, "Tpay"))
-        Assert.Equal(2420, Value(merged, 1, "smoney"))
+        ' April's pay 2300 and April's own full-attendance 100
+        Assert.Equal(2400, Value(merged, 1, "smoney"))
         Assert.Equal(62, Value(merged, 1, "WTotal"))
-        Assert.Equal(2358, Value(merged, 1, "Tpay"))
+        Assert.Equal(2338, Value(merged, 1, "Tpay"))
+        ' no base pay stored for June: May's 1800, not the legal minimum 1720
+        Assert.Equal(1800, CSeparationWage.CBsalary("L002", New DataTable(), "201906"))
     End Sub
 
     <Fact>
