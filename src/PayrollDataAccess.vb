@@ -36,7 +36,7 @@ Public Class PayrollDataAccess
     End Sub
 
     Public Shared Function CheckClientIP(ByVal TmpIP As String) As Boolean
-        Dim strSqlip As String = "select IP from BASE_IP_Control where GROUPCONTROL='薪資資料' and IP in(@TmpIP,'127.0.0.1')"
+        Dim strSqlip As String = "select IP from BASE_IP_Control where GROUPCONTROL='薪資資料' and IP=@TmpIP"
         Dim Sqlip As New SqlDataSource(PayrollDataAccess.connstrASO, strSqlip)
         AddSelectValue(Sqlip, "TmpIP", TmpIP)
         Dim Dvip As System.Data.DataView
@@ -111,7 +111,7 @@ Public Class PayrollDataAccess
             srcDeleteNews.Insert()
             Return True
         Catch ex As Exception
-            MsgBox("SetLeaveIdClosed:" & ex.Message)
+            System.Diagnostics.Trace.WriteLine("SetLeaveIdClosed:" & ex.Message)
             Return False
         End Try
     End Function
@@ -124,7 +124,7 @@ Public Class PayrollDataAccess
             srcDeleteNews.Insert()
             Return True
         Catch ex As Exception
-            MsgBox("SetLeaveIdClosed:" & ex.Message)
+            System.Diagnostics.Trace.WriteLine("SetLeaveIdClosed:" & ex.Message)
             Return False
         End Try
     End Function
@@ -136,7 +136,7 @@ Public Class PayrollDataAccess
             srcDeleteNews.Update()
             Return True
         Catch ex As Exception
-            MsgBox("SetLeaveIdClosed:" & ex.Message)
+            System.Diagnostics.Trace.WriteLine("SetLeaveIdClosed:" & ex.Message)
             Return False
         End Try
     End Function
@@ -148,7 +148,7 @@ Public Class PayrollDataAccess
             srcDeleteNews.Delete()
             Return True
         Catch ex As Exception
-            MsgBox("SetLeaveIdClosed:" & ex.Message)
+            System.Diagnostics.Trace.WriteLine("SetLeaveIdClosed:" & ex.Message)
             Return False
         End Try
     End Function
@@ -491,7 +491,7 @@ Public Class PayrollDataAccess
         Return Dv.ToTable("test", True, "Code", "Name", "Dept", "TYPE", "PyDate", "PayType", "Dept2", "TYPECODE", "Job_TypeCode", "Deptcode")
     End Function
     Public Shared Function GetBaseCadresData(ByVal TmpDate As String, ByVal TmpID As String, Optional ByVal TmpStr As String = Nothing) As DataTable
-        Dim Sql As New SqlDataSource(PayrollDataAccess.connstr, strSql多項在職人員資料幹部 + TmpStr + " or E_ZhiWu.Name in (select zh2.name from EmpDiaoZhi dz left join E_ZhiWu as zh2 on dz.newzhiwu= zh2.code where dz.NewZhiWu <> dz.OldZhiWu and dz.fdate  = (select max(fdate) from EmpDiaoZhi where newcode = dz.oldzhiwu and fdate <= '" & PayrollDataAccess.TransLastDateNO(TmpDate, 0) & "') and dz.newcode = Q.Code and zh2.Code in " & strSqlEmployee幹部工種名稱 & ")) and Q.PyDate <'" & TransLastDateNO(TmpDate, 1) & "' and Q.ID Not in (" & TmpID & ") order by dept")
+        Dim Sql As New SqlDataSource(PayrollDataAccess.connstr, strSql多項在職人員資料幹部 + TmpStr + " or E_ZhiWu.Name in (select zh2.name from EmpDiaoZhi dz left join E_ZhiWu as zh2 on dz.newzhiwu= zh2.code where dz.NewZhiWu <> dz.OldZhiWu and dz.fdate  = (select max(fdate) from EmpDiaoZhi where newcode = dz.newcode and fdate <= '" & PayrollDataAccess.TransLastDateNO(TmpDate, 0) & "') and dz.newcode = Q.Code and zh2.Code in " & strSqlEmployee幹部工種名稱 & ")) and Q.PyDate <'" & TransLastDateNO(TmpDate, 1) & "' and Q.ID Not in (" & TmpID & ") order by dept")
         Dim Dv As System.Data.DataView
         Dv = Sql.Select(New DataSourceSelectArguments())
         Return Dv.ToTable("test", True, "Code", "Name", "Dept", "TYPE", "PyDate", "PayType", "Dept2", "TYPECODE", "Job_TypeCode", "DeptCode")

@@ -80,6 +80,7 @@ Public Class PayrollDataAccessTests
         StandIn.Start("ASO=checks_aso.sql", "XyHr=checks_xyhr.sql", "TestTable2=checks_testtable2.sql")
         Assert.Equal("True", PayrollDataAccess.SETValuesInsert("INSERT INTO ManualModifyPrice (code, name, EditH, date) VALUES ('B001', '陳大文', 150, '201905')"))
         Assert.Equal("True", PayrollDataAccess.SETValuesUpdate("UPDATE ManualModifyPrice SET EditH = 200 WHERE code = 'B001' AND date = '201905'"))
+        Assert.Equal("False", PayrollDataAccess.SETValuesInsert("INSERT INTO NoSuchTable (code) VALUES ('B001')"))
         Assert.Equal("True", PayrollDataAccess.SETValuesDelete("DELETE FROM ManualModifyPrice WHERE code = 'B002' AND date = '201905'"))
         Dim edits As DataTable = PayrollDataAccess.GetTmpTable未處理("SELECT code, EditH FROM ManualModifyPrice")
         Assert.Equal({"B001:200"}, edits.Rows.Cast(Of DataRow)().Select(Function(r) r("code") & ":" & CDbl(r("EditH"))).ToArray())

@@ -1,5 +1,6 @@
 INSERT INTO BASE_IP_Control (IP, GROUPCONTROL) VALUES ('192.168.5.5', '薪資資料')
 INSERT INTO BASE_IP_Control (IP, GROUPCONTROL) VALUES ('192.168.5.6', '出勤資料')
+INSERT INTO BASE_IP_Control (IP, GROUPCONTROL) VALUES ('127.0.0.1', '薪資資料')
 INSERT INTO FullWorkDay (NAME, code, Dept, job_type, FullDay, Date) VALUES ('陳大文', 'B001', '針車一組', '計件', 25, '201905')
 INSERT INTO FullWorkDay (NAME, code, Dept, job_type, FullDay, Date) VALUES ('李小華', 'M001', '針車一組', '手工', 24, '201904')
 INSERT INTO FullWorkDay (NAME, code, Dept, job_type, FullDay, Date) VALUES ('李小華', 'M001', '針車一組', '手工', 26, '201905')
