@@ -105,10 +105,10 @@ Public Class PayrollDataAccess
     End Function
     Public Shared Function SETValuesInsert(ByVal strSQL As String) As String
         Try
-            Dim srcDeleteNews As SqlDataSource
-            srcDeleteNews = New SqlDataSource(PayrollDataAccess.connstrASO, "")
-            srcDeleteNews.InsertCommand = strSQL
-            srcDeleteNews.Insert()
+            Dim srcStatement As SqlDataSource
+            srcStatement = New SqlDataSource(PayrollDataAccess.connstrASO, "")
+            srcStatement.InsertCommand = strSQL
+            srcStatement.Insert()
             Return True
         Catch ex As Exception
             System.Diagnostics.Trace.WriteLine("SetLeaveIdClosed:" & ex.Message)
@@ -118,10 +118,10 @@ Public Class PayrollDataAccess
 
     Public Shared Function SETValuesInsertTestTable2(ByVal strSQL As String) As String
         Try
-            Dim srcDeleteNews As SqlDataSource
-            srcDeleteNews = New SqlDataSource(PayrollDataAccess.connstrTestTable2, "")
-            srcDeleteNews.InsertCommand = strSQL
-            srcDeleteNews.Insert()
+            Dim srcStatement As SqlDataSource
+            srcStatement = New SqlDataSource(PayrollDataAccess.connstrTestTable2, "")
+            srcStatement.InsertCommand = strSQL
+            srcStatement.Insert()
             Return True
         Catch ex As Exception
             System.Diagnostics.Trace.WriteLine("SetLeaveIdClosed:" & ex.Message)
@@ -130,10 +130,10 @@ Public Class PayrollDataAccess
     End Function
     Public Shared Function SETValuesUpdate(ByVal strSQL As String) As String
         Try
-            Dim srcDeleteNews As SqlDataSource
-            srcDeleteNews = New SqlDataSource(PayrollDataAccess.connstrASO, "")
-            srcDeleteNews.UpdateCommand = strSQL
-            srcDeleteNews.Update()
+            Dim srcStatement As SqlDataSource
+            srcStatement = New SqlDataSource(PayrollDataAccess.connstrASO, "")
+            srcStatement.UpdateCommand = strSQL
+            srcStatement.Update()
             Return True
         Catch ex As Exception
             System.Diagnostics.Trace.WriteLine("SetLeaveIdClosed:" & ex.Message)
@@ -142,10 +142,10 @@ Public Class PayrollDataAccess
     End Function
     Public Shared Function SETValuesDelete(ByVal strSQL As String) As String
         Try
-            Dim srcDeleteNews As SqlDataSource
-            srcDeleteNews = New SqlDataSource(PayrollDataAccess.connstrASO, "")
-            srcDeleteNews.DeleteCommand = strSQL
-            srcDeleteNews.Delete()
+            Dim srcStatement As SqlDataSource
+            srcStatement = New SqlDataSource(PayrollDataAccess.connstrASO, "")
+            srcStatement.DeleteCommand = strSQL
+            srcStatement.Delete()
             Return True
         Catch ex As Exception
             System.Diagnostics.Trace.WriteLine("SetLeaveIdClosed:" & ex.Message)
