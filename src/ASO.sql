@@ -231,7 +231,7 @@ CREATE TABLE Expectations (
 )
 GO
 CREATE TABLE NationalHolidays (
-    date nvarchar(20) NULL,  -- dates as text: MakeSalary.GetTmp特例月份 compares it with a yyyyMM key, which fails on datetime
+    date datetime NULL,
     ONTE nvarchar(100) NULL
 )
 GO

@@ -22,16 +22,6 @@ Public Class CMonthly
         TmpDataSource.SelectParameters.Add(TmpParameter)
     End Sub
 
-    Private Shared Sub ExecuteMonthlyCommand(ByVal TmpSql As String, ByVal ParamArray TmpParameters() As SqlParameter)
-        Using TmpConnection As New SqlConnection(connstrASO)
-            Using TmpCommand As New SqlCommand(TmpSql, TmpConnection)
-                TmpCommand.Parameters.AddRange(TmpParameters)
-                TmpConnection.Open()
-                TmpCommand.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     Private Shared Function NumberOrZero(ByVal TmpValue As Object) As Object
         If TmpValue Is Nothing OrElse IsDBNull(TmpValue) OrElse TmpValue.ToString = "" Then
             Return 0
@@ -158,7 +148,7 @@ Public Class CMonthly
                 If PayrollDataAccess.FindCreated(TmpDatatable.Rows(I).Item("CODE").ToString, "MonthlySalaryOfCadres", TmpDate) = 0 And TmpDatatable.Rows(I).Item("CODE").ToString <> "" Then
                     tmpInsertstr = "insert into MonthlySalaryOfCadres(DeptCode,DEPT,NAME,CODE,Job_TypeCode,JOB_TYPE,Hire_Date1,Hire_Date2,PayType,Fulldays,Adays,sdays,Arate,Bpaid,Bsalary,Fbonus,Dallowance,Obonus,InspectionRate,OvertimeM,ForceBonus,Bonus,Ppay,LastPpay,Tpay,DATE,CreateTime) values(@DeptCode,@DEPT,@NAME,@CODE,@Job_TypeCode,@JOB_TYPE,@Hire_Date1,@Hire_Date2,@PayType,@Fulldays,@Adays,@sdays,@Arate,@Bpaid,@Bsalary,@Fbonus,@Dallowance,@Obonus,@InspectionRate,@OvertimeM,@ForceBonus,@Bonus,@Ppay,@LastPpay,@Tpay,@DATE,@CreateTime)"
                     If TmpDatatable.Rows(I).Item("CODE").ToString <> "" Then
-                        ExecuteMonthlyCommand(tmpInsertstr, _
+                        PayrollDataAccess.ExecuteCommand(tmpInsertstr, _
                             New SqlParameter("@DeptCode", TmpDatatable.Rows(I).Item("DeptCode").ToString), _
                             New SqlParameter("@DEPT", TmpDatatable.Rows(I).Item("DEPT").ToString), _
                             New SqlParameter("@NAME", TmpDatatable.Rows(I).Item("NAME").ToString), _
@@ -678,7 +668,7 @@ Public Class CMonthly
                 If PayrollDataAccess.FindCreated(TmpDatatable.Rows(I).Item("CODE").ToString, "MonthlySalaryOfCadres", TmpDate) = 0 And TmpDatatable.Rows(I).Item("CODE").ToString <> "" Then
                     tmpInsertstr = "insert into MonthlySalaryOfCadres(DeptCode,DEPT,NAME,CODE,Job_TypeCode,JOB_TYPE,Hire_Date1,Hire_Date2,PayType,Fulldays,Adays,sdays,Arate,Bpaid,Bsalary,Fbonus,Dallowance,Obonus,InspectionRate,OvertimeM,ForceBonus,Bonus,Ppay,LastPpay,Tpay,DATE,CreateTime) values(@DeptCode,@DEPT,@NAME,@CODE,@Job_TypeCode,@JOB_TYPE,@Hire_Date1,@Hire_Date2,@PayType,@Fulldays,@Adays,@sdays,@Arate,@Bpaid,@Bsalary,@Fbonus,@Dallowance,@Obonus,@InspectionRate,@OvertimeM,@ForceBonus,@Bonus,@Ppay,@LastPpay,@Tpay,@DATE,@CreateTime)"
                     If TmpDatatable.Rows(I).Item("CODE").ToString <> "" Then
-                        ExecuteMonthlyCommand(tmpInsertstr, _
+                        PayrollDataAccess.ExecuteCommand(tmpInsertstr, _
                             New SqlParameter("@DeptCode", TmpDatatable.Rows(I).Item("DeptCode").ToString), _
                             New SqlParameter("@DEPT", TmpDatatable.Rows(I).Item("DEPT").ToString), _
                             New SqlParameter("@NAME", TmpDatatable.Rows(I).Item("NAME").ToString), _
@@ -903,7 +893,7 @@ Public Class CMonthly
             If CheckBpaidWork(TmpTable定薪.Rows(I).Item("Code").ToString.Trim, TmpTable定薪.Rows(I).Item("Bpaid"), TmpTable定薪.Rows(I).Item("Date").ToString.Trim) = 0 Then
 
                 Dim strsql As String = "Update MonthlySalaryOfCadres set Bpaid = @Bpaid,Dallowance = @Bpaid - @Bsalary,Ppay = @Bpaid + Fbonus + OvertimeM + ForceBonus where code=@code and date=@date"
-                ExecuteMonthlyCommand(strsql, _
+                PayrollDataAccess.ExecuteCommand(strsql, _
                     New SqlParameter("@Bpaid", TmpTable定薪.Rows(I).Item("Bpaid")), _
                     New SqlParameter("@Bsalary", TmpTable定薪.Rows(I).Item("Bsalary")), _
                     New SqlParameter("@code", TmpTable定薪.Rows(I).Item("Code").ToString.Trim), _
@@ -912,7 +902,7 @@ Public Class CMonthly
                 Dim Tmptax As Double = MakeSalary.CTAX扣款(FindPpayMonthWork(TmpTable定薪.Rows(I).Item("Code").ToString.Trim, TmpTable定薪.Rows(I).Item("Date").ToString.Trim))
 
                 Dim strsql2 As String = "Update PayCharge set WTotal= WTotal+@Tax - Tax , Tax = @Tax  where code=@code and date=@date"
-                ExecuteMonthlyCommand(strsql2, _
+                PayrollDataAccess.ExecuteCommand(strsql2, _
                     New SqlParameter("@Tax", Tmptax), _
                     New SqlParameter("@code", TmpTable定薪.Rows(I).Item("Code").ToString.Trim), _
                     New SqlParameter("@date", TmpTable定薪.Rows(I).Item("Date").ToString.Trim))

@@ -202,81 +202,36 @@ Public Class MakeSalary
             TmpPaychargeDB = TmpTable
             For TmpIndex = 0 To TmpPaychargeDB.Rows.Count - 1
                 If PayrollDataAccess.FindCreated(TmpPaychargeDB.Rows(TmpIndex)("CODE").ToString.Trim, "PayCharge", TmpDate) = 0 And TmpPaychargeDB.Rows(TmpIndex)("CODE").ToString <> "" Then
-                    sql = "insert into PayCharge(DeptCode,DEPT,NAME,CODE,Job_TypeCode,JOB_TYPE,Hire_Date1,Hire_Date2,PayType,Fulldays,Adays,sdays,Arate,Fcard,Fcolthes,Meals,cabinet,CouplesRoom,Absenteeism,Late,NAttendance,Fine,SocialSecurity,Ginsurance,Ucard,Tax,Borrowing,Other,WTotal,Date,CreateTime) values('"
-                    sql = sql & TmpPaychargeDB.Rows(TmpIndex)("DeptCode") & "','"
-                    sql = sql & TmpPaychargeDB.Rows(TmpIndex)("DEPT") & "','"
-                    sql = sql & TmpPaychargeDB.Rows(TmpIndex)("NAME") & "','"
-                    sql = sql & TmpPaychargeDB.Rows(TmpIndex)("CODE") & "','"
-                    sql = sql & TmpPaychargeDB.Rows(TmpIndex)("Job_TypeCode") & "','"
-                    sql = sql & TmpPaychargeDB.Rows(TmpIndex)("JOB_TYPE") & "','"
-                    sql = sql & TransDate扣款(TmpPaychargeDB.Rows(TmpIndex)("Hire_Date1")) & "','"
-                    sql = sql & TransDate扣款(TmpPaychargeDB.Rows(TmpIndex)("Hire_Date2")) & "','"
-                    sql = sql & TmpPaychargeDB.Rows(TmpIndex)("PayType") & "',"
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Fulldays").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Adays").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("sdays").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Arate").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Fcard").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Fcolthes").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Meals").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("cabinet").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("CouplesRoom").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Absenteeism").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Late").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("NAttendance").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Fine").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("SocialSecurity").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Ginsurance").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Ucard").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Tax").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Borrowing").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Other").ToString) & ","
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("WTotal").ToString) + GetSpecialWTotal(TmpPaychargeDB.Rows(TmpIndex)("CODE"), Get特殊扣款(TmpDate), TmpDate) & ",'"
-                    sql = sql & TmpDate & "','"
-                    sql = sql & TransDate扣款(Now) & "')"
+                    sql = "insert into PayCharge(DeptCode,DEPT,NAME,CODE,Job_TypeCode,JOB_TYPE,Hire_Date1,Hire_Date2,PayType,Fulldays,Adays,sdays,Arate,Fcard,Fcolthes,Meals,cabinet,CouplesRoom,Absenteeism,Late,NAttendance,Fine,SocialSecurity,Ginsurance,Ucard,Tax,Borrowing,Other,WTotal,Date,CreateTime) values(@DeptCode,@DEPT,@NAME,@CODE,@Job_TypeCode,@JOB_TYPE,@Hire_Date1,@Hire_Date2,@PayType,@Fulldays,@Adays,@sdays,@Arate,@Fcard,@Fcolthes,@Meals,@cabinet,@CouplesRoom,@Absenteeism,@Late,@NAttendance,@Fine,@SocialSecurity,@Ginsurance,@Ucard,@Tax,@Borrowing,@Other,@WTotal,@Date,@CreateTime)"
                     If TmpPaychargeDB.Rows(TmpIndex)("CODE").ToString <> "" Then
-                        PayrollDataAccess.SETValuesInsert(sql)
+                        PayrollDataAccess.ExecuteCommand(sql, PayChargeParameters扣款(TmpPaychargeDB.Rows(TmpIndex), TmpDate))
                     End If
 
                 Else
-                    sql = "update PayCharge set DeptCode='" & TmpPaychargeDB.Rows(TmpIndex)("DeptCode") & "',DEPT='"
-                    sql = sql & TmpPaychargeDB.Rows(TmpIndex)("DEPT") & "',NAME='"
-                    sql = sql & TmpPaychargeDB.Rows(TmpIndex)("NAME") & "',CODE='"
-                    sql = sql & TmpPaychargeDB.Rows(TmpIndex)("CODE") & "',Job_TypeCode='"
-                    sql = sql & TmpPaychargeDB.Rows(TmpIndex)("Job_TypeCode") & "',JOB_TYPE='"
-                    sql = sql & TmpPaychargeDB.Rows(TmpIndex)("JOB_TYPE") & "',Hire_Date1='"
-                    sql = sql & TransDate扣款(TmpPaychargeDB.Rows(TmpIndex)("Hire_Date1")) & "',Hire_Date2='"
-                    sql = sql & TransDate扣款(TmpPaychargeDB.Rows(TmpIndex)("Hire_Date2")) & "',PayType='"
-                    sql = sql & TmpPaychargeDB.Rows(TmpIndex)("PayType") & "', Fulldays="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Fulldays").ToString) & ",Adays="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Adays").ToString) & ",sdays="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("sdays").ToString) & ",Arate="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Arate").ToString) & ",Fcard="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Fcard").ToString) & ",Fcolthes="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Fcolthes").ToString) & ",Meals="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Meals").ToString) & ",cabinet="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("cabinet").ToString) & ",CouplesRoom="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("CouplesRoom").ToString) & ",Absenteeism="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Absenteeism").ToString) & ",Late="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Late").ToString) & ",NAttendance="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("NAttendance").ToString) & ",Fine="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Fine").ToString) & ",SocialSecurity="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("SocialSecurity").ToString) & ",Ginsurance="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Ginsurance").ToString) & ",Ucard="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Ucard").ToString) & ",Tax="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Tax").ToString) & ",Borrowing="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Borrowing").ToString) & ",Other="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("Other").ToString) & ",WTotal="
-                    sql = sql & FindSpaceTo0扣款(TmpPaychargeDB.Rows(TmpIndex)("WTotal").ToString) + GetSpecialWTotal(TmpPaychargeDB.Rows(TmpIndex)("CODE"), Get特殊扣款(TmpDate), TmpDate) & ",Date='"
-                    sql = sql & TmpDate & "' where CODE='" & TmpPaychargeDB.Rows(TmpIndex)("CODE") & "' and  Date ='" & TmpDate & "'"
+                    sql = "update PayCharge set DeptCode=@DeptCode,DEPT=@DEPT,NAME=@NAME,CODE=@CODE,Job_TypeCode=@Job_TypeCode,JOB_TYPE=@JOB_TYPE,Hire_Date1=@Hire_Date1,Hire_Date2=@Hire_Date2,PayType=@PayType,Fulldays=@Fulldays,Adays=@Adays,sdays=@sdays,Arate=@Arate,Fcard=@Fcard,Fcolthes=@Fcolthes,Meals=@Meals,cabinet=@cabinet,CouplesRoom=@CouplesRoom,Absenteeism=@Absenteeism,Late=@Late,NAttendance=@NAttendance,Fine=@Fine,SocialSecurity=@SocialSecurity,Ginsurance=@Ginsurance,Ucard=@Ucard,Tax=@Tax,Borrowing=@Borrowing,Other=@Other,WTotal=@WTotal,Date=@Date where CODE=@CODE and  Date =@Date"
                     If TmpPaychargeDB.Rows(TmpIndex)("CODE").ToString <> "" Then
-                        PayrollDataAccess.SETValuesUpdate(sql)
+                        PayrollDataAccess.ExecuteCommand(sql, PayChargeParameters扣款(TmpPaychargeDB.Rows(TmpIndex), TmpDate))
                     End If
 
                 End If
             Next
         End If
     End Sub
+    Private Shared Function PayChargeParameters扣款(dr As DataRow, TmpDate As String) As SqlParameter()
+        Dim TmpParameters As New List(Of SqlParameter)
+        For Each TmpField As String In {"DeptCode", "DEPT", "NAME", "CODE", "Job_TypeCode", "JOB_TYPE", "PayType"}
+            TmpParameters.Add(New SqlParameter("@" & TmpField, dr(TmpField).ToString))
+        Next
+        TmpParameters.Add(New SqlParameter("@Hire_Date1", TransDate扣款(dr("Hire_Date1"))))
+        TmpParameters.Add(New SqlParameter("@Hire_Date2", TransDate扣款(dr("Hire_Date2"))))
+        For Each TmpField As String In {"Fulldays", "Adays", "sdays", "Arate", "Fcard", "Fcolthes", "Meals", "cabinet", "CouplesRoom", "Absenteeism", "Late", "NAttendance", "Fine", "SocialSecurity", "Ginsurance", "Ucard", "Tax", "Borrowing", "Other"}
+            TmpParameters.Add(New SqlParameter("@" & TmpField, CDbl(FindSpaceTo0扣款(dr(TmpField).ToString))))
+        Next
+        TmpParameters.Add(New SqlParameter("@WTotal", FindSpaceTo0扣款(dr("WTotal").ToString) + GetSpecialWTotal(dr("CODE"), Get特殊扣款(TmpDate), TmpDate)))
+        TmpParameters.Add(New SqlParameter("@Date", TmpDate))
+        TmpParameters.Add(New SqlParameter("@CreateTime", TransDate扣款(Now)))
+        Return TmpParameters.ToArray
+    End Function
     Public Shared Function Getmoney(TmpTable As DataTable, TmpDate As String, flag As Integer) As DataTable
 
         Dim TmpTable3 As New DataTable
@@ -663,14 +618,15 @@ Public Class MakeSalary
         Return Value * 2
     End Function
     Public Shared Function GetTmp特例月份(Tmpdate As String) As Boolean
-        Dim sqlcmd = New SqlDataSource(PayrollDataAccess.connstrASO, "select * from NationalHolidays where date=@Tmpdate and ONTE like '%春節%'")
-        AddSelectParameter(sqlcmd, "Tmpdate", Tmpdate)
+        Dim sqlcmd = New SqlDataSource(PayrollDataAccess.connstrASO, "select * from NationalHolidays where DATEPART(yyyy,date)=@TmpYear and DATEPART(MM,date)=@TmpMonth and ONTE like '%春節%'")
+        sqlcmd.SelectParameters.Add("TmpYear", TypeCode.Int32, Tmpdate.Substring(0, 4))
+        sqlcmd.SelectParameters.Add("TmpMonth", TypeCode.Int32, Tmpdate.Substring(4, 2))
         Dim dv2 As DataView = sqlcmd.Select(New DataSourceSelectArguments())
         Dim dt2 As DataTable = dv2.ToTable
-        If dt2.Rows.Count - 1 > 0 Then
+        If dt2.Rows.Count > 0 Then
             Return True
         Else
-            Return True
+            Return False
         End If
     End Function
     Public Shared Function Getcabinet(Code As String, TmpDate As String) As Double
@@ -753,7 +709,7 @@ Public Class MakeSalary
         Return Value
     End Function
     Public Shared Function GetSpecialCharge名單(TmpDate As String) As DataTable
-        Dim sqlc As String = "select name,code,Charge,Date from SocialSecurity where code not in(select code from PieceRateWorkers where date=@TmpDate and version=2 " & _
+        Dim sqlc As String = "select name,code,Charge,Date from SocialSecurity where code not in(select code from PieceRateWorkers where date=@TmpDate and version=3 " & _
                        "union select code from MonthlySalaryOfCadres where date=@TmpDate union select code from CadresValuebonus where date=@TmpDate) and date=@TmpDate " & _
                        "union select name,code,Charge,Date from SocialSecurity where date = @TmpDate and code in (select code from CadresValuebonus where date=@TmpDate and Arate = 0 " & _
                        "union select code from MonthlySalaryOfCadres where date=@TmpDate and Arate = 0  )"
@@ -781,15 +737,10 @@ Public Class MakeSalary
         sql = "delete SpecialCharge where date='" & PayrollDataAccess.TransLastDate(TmpDate, 1) & "'"
         PayrollDataAccess.SETValuesDelete(sql)
         For i = 0 To TmpTable特殊扣款名單.Rows.Count - 1
-            sql = "insert into SpecialCharge(name,code,SocialSecurity,Ginsurance,WTotal,Date)values('"
-            sql = sql & TmpTable特殊扣款名單.Rows(i)("name").ToString & "','"
-            sql = sql & TmpTable特殊扣款名單.Rows(i)("code").ToString & "',"
-            sql = sql & TmpTable特殊扣款名單.Rows(i)("Charge") & ","
-            sql = sql & 2 & ","
-            sql = sql & TmpTable特殊扣款名單.Rows(i)("Charge") + 2 & ",'"
-            sql = sql & PayrollDataAccess.TransLastDate(TmpDate, 1) & "')"
+            sql = "insert into SpecialCharge(name,code,SocialSecurity,Ginsurance,WTotal,Date)values(@name,@code,@Charge,2,@WTotal,@Date)"
             If TmpTable特殊扣款名單.Rows(i)("CODE").ToString <> "" Then
-                PayrollDataAccess.SETValuesInsert(sql)
+                PayrollDataAccess.ExecuteCommand(sql, New SqlParameter("@name", TmpTable特殊扣款名單.Rows(i)("name").ToString), New SqlParameter("@code", TmpTable特殊扣款名單.Rows(i)("code").ToString), _
+                    New SqlParameter("@Charge", TmpTable特殊扣款名單.Rows(i)("Charge")), New SqlParameter("@WTotal", TmpTable特殊扣款名單.Rows(i)("Charge") + 2), New SqlParameter("@Date", PayrollDataAccess.TransLastDate(TmpDate, 1)))
             End If
         Next
     End Sub

@@ -152,6 +152,15 @@ Public Class PayrollDataAccess
             Return False
         End Try
     End Function
+    Public Shared Sub ExecuteCommand(ByVal strSQL As String, ByVal ParamArray TmpParameters() As SqlParameter)
+        Using TmpConnection As New SqlConnection(PayrollDataAccess.connstrASO)
+            Using TmpCommand As New SqlCommand(strSQL, TmpConnection)
+                TmpCommand.Parameters.AddRange(TmpParameters)
+                TmpConnection.Open()
+                TmpCommand.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
     Public Shared Function FindCreated(ByVal Code As String, ByVal TmpTable As String, ByVal Tmpdate As String) As Integer
         Dim Sql As New SqlDataSource(PayrollDataAccess.connstrASO, "select * from " & TmpTable & " where  code =@Code and date =@Tmpdate")
         AddSelectValue(Sql, "Code", Code)

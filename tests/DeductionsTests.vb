@@ -23,11 +23,24 @@ Public Class DeductionsTests
     End Sub
 
     <Fact>
+    Public Sub D1_meals_are_30_days_when_the_days_less_leave_reach_the_second_full_days_outside_a_spring_festival_month()
+        Start()
+        StandIn.Execute("ASOConnectionString2", "INSERT INTO FullWorkDay (NAME, code, FullDay, Date) VALUES ('李二', 'A002', 18, '201905-2')")
+        Dim payTable As DataTable = StandIn.Rows("select * from PieceRateWorkers where date='201905' and version=3")
+        ' A002: 20 days worked of 26, 18 needed in the second count.
+        Expect.Fields(Expect.Row(MakeSalary.TransTableV3扣款(payTable, "201905", 1, "自動"), "CODE", "A002"), "Meals", 60)
+        StandIn.Execute("ASOConnectionString2", "INSERT INTO NationalHolidays (date, ONTE) VALUES ('2019-05-06', '春節')")
+        Expect.Fields(Expect.Row(MakeSalary.TransTableV3扣款(payTable, "201905", 1, "自動"), "CODE", "A002"), "Meals", 40)
+    End Sub
+
+    <Fact>
     Public Sub D1_inserts_once_then_updates_the_same_rows()
         Start()
+        StandIn.Execute("ASOConnectionString2", "UPDATE MonthlySalaryOfCadres SET NAME = @p0 WHERE CODE = 'B001'", "張'三")
         Dim payTable As DataTable = StandIn.Rows("select * from MonthlySalaryOfCadres where date='201905'")
         MakeSalary.InsertPayChargeForAll扣款(MakeSalary.TransTableV3扣款(payTable, "201905", 2, "自動"), "201905")
         Dim first As DataTable = StandIn.Rows("select * from PayCharge where date='201905'")
+        Assert.Equal("張'三", Expect.Row(first, "CODE", "B001")("NAME"))
         ' 24 of 26 days: 8% of the 3000 base pay; 2 late marks = 0.3 x Fbonus 200; tax (3900 - 240 - 3500) x 3%.
         Expect.Fields(Expect.Row(first, "CODE", "B001"), "Arate,Meals,CouplesRoom,Late,NAttendance,SocialSecurity,Tax,WTotal", 0.92, 48, 200, 60, 240, 300, 4.8, 854.8)
         Expect.Fields(Expect.Row(first, "CODE", "B002"), "Arate,NAttendance,Tax,WTotal", 0, 2500, 0, 2782)
@@ -57,11 +70,16 @@ Public Class DeductionsTests
     <Fact>
     Public Sub D2_carries_social_security_of_people_without_pay_into_next_month()
         Start()
+        StandIn.Execute("ASOConnectionString2", "UPDATE SocialSecurity SET name = @p0 WHERE code = 'S001'", "林'五")
+        ' A008 is paid in the final version 3 only: D1 charges him there.
+        StandIn.Execute("ASOConnectionString2", "INSERT INTO PieceRateWorkers (Version, CODE, Smoney, Date) VALUES (3, 'A008', 3000, '201905')")
+        StandIn.Execute("ASOConnectionString2", "INSERT INTO SocialSecurity (name, code, Charge, date) VALUES ('孫八', 'A008', 260, '201905')")
         MakeSalary.InsertSpecialCharge特殊扣款(MakeSalary.GetSpecialCharge名單("201905"), "201905")
 
         Dim carried As DataTable = StandIn.Rows("select * from SpecialCharge where Date='201906'")
         Assert.Equal(2, carried.Rows.Count)
         Expect.Fields(Expect.Row(carried, "CODE", "S001"), "SocialSecurity,Ginsurance,WTotal", 300, 2, 302)
+        Assert.Equal("林'五", Expect.Row(carried, "CODE", "S001")("name"))
         Expect.Fields(Expect.Row(carried, "CODE", "B002"), "SocialSecurity,Ginsurance,WTotal", 280, 2, 282)
         Assert.Equal(1, StandIn.Rows("select * from SpecialCharge where Date='201905'").Rows.Count)
     End Sub
