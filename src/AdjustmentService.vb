@@ -53,7 +53,7 @@ Public Class AdjustmentService
             InStr(TmpTable1.Rows(i).Item("job_type"), "組長") > 0 Then
                 TmpTable1.Rows(i).Item("HandRate") = 100 * IIf(Tmp幹部微調 = 0, 1, Tmp幹部微調)
                 If InStr(TmpTable1.Rows(i).Item("job_type"), "代理組長") > 0 Then
-                    TmpTable1.Rows(i).Item("FullDayAverage") = (Find平均系統微調("", Dt幹部應發) + Find平均系統微調("", Dt幹部應發)) / 2 '(現工現料應發數+跨部車應發數)/2
+                    TmpTable1.Rows(i).Item("FullDayAverage") = (Find平均系統微調(TmpTable1.Rows(i).Item("Job_type"), Dt幹部應發) + Find平均系統微調(TmpTable1.Rows(i).Item("Job_type"), Dt幹部應發)) / 2 ' 同職稱應發平均數
                     TmpTable1.Rows(i).Item("StandardAverage") = C幹部薪資基礎資料系統微調(TmpTable1.Rows(i).Item("job_type"), Dt幹部基礎, "JOB_TYPE_Ex")
                     TmpTable1.Rows(i).Item("name") = TmpTable1.Rows(i).Item("name")
                     TmpTable1.Rows(i).Item("SysAdJust") = Math.Max((TmpTable1.Rows(i).Item("StandardAverage") - TmpTable1.Rows(i).Item("FullDayAverage")) * TmpTable1.Rows(i).Item("HandRate") / 100, 0) * TmpTable1.Rows(i).Item("Arate")

@@ -122,6 +122,8 @@ Public Class DeductionsTests
     <Fact>
     Public Sub A1_fills_the_adjustments_and_stores_them_for_CWorkers()
         Start()
+        StandIn.Execute("ASOConnectionString2", "INSERT INTO CadresValuebonus (DeptCode, DEPT, NAME, CODE, JOB_TYPE, Arate, Smoney, LastPpay, DATE) VALUES ('6201', '針車一組', '吳十', 'C005', '代理組長', 1, 5000, 4900, '201905')")
+        StandIn.Execute("ASOConnectionString2", "INSERT INTO CadresValuebonusSpec (JOB_CODE, JOB_TYPE, JOB_TYPE_Ex, CalculateType, Date) VALUES ('62010', '代理組長', 5600, 1, '201905')")
         ' As the page: of the cadres, the 組長 of the sewing departments only (C003, 課長, is left out).
         Dim view As DataTable = StandIn.Rows("select DeptCode, DEPT, CODE, NAME, Job_type=JOB_TYPE, Arate, Smoney, lastPpay=LastPpay from PieceRateWorkers where date='201905' and version=2 " &
                                              "union all select DeptCode, DEPT, CODE, NAME, JOB_TYPE, Arate, Smoney, LastPpay from CadresValuebonus where DATE='201905' and JOB_TYPE like '%組長%' and DeptCode in " & PayrollDataAccess.TmpStr針車部門名稱)
@@ -138,8 +140,10 @@ Public Class DeductionsTests
         Expect.Fields(Expect.Row(t, "CODE", "A002"), "SysAdJust,ASmoney", 0, 3400)
         ' 組長: (6500 from CadresValuebonusSpec - 6000) x 120%.
         Expect.Fields(Expect.Row(t, "CODE", "C001"), "HandRate,FullDayAverage,StandardAverage,SysAdJust,ASmoney", 120, 6000, 6500, 600, 6600)
+        ' 代理組長: against the average of the 代理組長, (5600 - 5000) x 120%.
+        Expect.Fields(Expect.Row(t, "CODE", "C005"), "FullDayAverage,StandardAverage,SysAdJust", 5000, 5600, 720)
         Dim stored As DataTable = CWorkers.Get系統應發調整("201905")
-        Assert.Equal(4, stored.Rows.Count)
+        Assert.Equal(5, stored.Rows.Count)
         Expect.Fields(Expect.Row(stored, "CODE", "A001"), "SysAdJust", 990)
         Expect.Fields(Expect.Row(stored, "CODE", "A003"), "SysAdJust", 990)
         Expect.Fields(CWorkers.Get系統應發調整("201904").Rows(0), "SysAdJust", 50)
