@@ -368,7 +368,7 @@ Public Class CWorkers
             j = Check部門COUNT(TmpTableDept, TmpTable員工基本資料.Rows(i)("deptcode").ToString.Trim)
             If j > 0 Then
                 k = Check部門有無(TmpTableDept, TmpTable員工基本資料.Rows(i)("deptcode").ToString.Trim)
-                TmpTableDept.Rows(k)("money") = CInt(TmpTableDept.Rows(k)("money")) + TmpTable.Rows(i)("AOvalue")
+                TmpTableDept.Rows(k)("money") = TmpTableDept.Rows(k)("money") + TmpTable.Rows(i)("AOvalue")
             Else
                 TmpTableDept.Rows(TmpTableDept.Rows.Count - 1)("Dept_code") = TmpTable員工基本資料.Rows(i)("deptcode")
                 TmpTableDept.Rows(TmpTableDept.Rows.Count - 1)("Dept_name") = TmpTable員工基本資料.Rows(i)("dept")
@@ -388,7 +388,7 @@ Public Class CWorkers
             j = Check部門COUNT(TmpTableDept, TmpTable員工基本資料.Rows(i)("deptcode").ToString.Trim)
             If j > 0 Then
                 k = Check部門有無(TmpTableDept, TmpTable員工基本資料.Rows(i)("deptcode").ToString.Trim)
-                TmpTableDept.Rows(k)("money") = CInt(TmpTableDept.Rows(k)("money")) + TmpTable.Rows(i)("ASvalue") * TmpTable.Rows(i)("Arate")
+                TmpTableDept.Rows(k)("money") = TmpTableDept.Rows(k)("money") + TmpTable.Rows(i)("ASvalue") * TmpTable.Rows(i)("Arate")
             Else
                 TmpTableDept.Rows(TmpTableDept.Rows.Count - 1)("Dept_code") = TmpTable員工基本資料.Rows(i)("deptcode")
                 TmpTableDept.Rows(TmpTableDept.Rows.Count - 1)("money") = TmpTable.Rows(i)("ASvalue") * TmpTable.Rows(i)("Arate")
@@ -685,8 +685,9 @@ Public Class CWorkers
             For i = 0 To TmpTable.Rows.Count - 1
                 For j = 1 To 3
                     If PayrollDataAccess.FindCreatedNoDate(TmpTable.Rows(i)("CODE").ToString, "PieceRateWorkers", " and date = '" & SqlText計薪(TmpDate) & "' and Version =" & j) = 0 And TmpTable.Rows(i)("CODE").ToString <> "" Then
-                        Tmpstr = "INSERT INTO PieceRateWorkers (Version,DEPT,NAME,CODE,JOB_TYPE,Hire_Date1,Hire_Date2,PayDate,PayType,Fulldays,Adays,sdays,Arate,Fbonus,TCinvestment,TCinvestmentSupport,SSubsidies,PTIME,AOvalue,ASvalue,ARvalue,RateReached,complement,HighestOvertime,Smoney,SEMoney,LastPpay,SERate,Overhead,OTCRate,Tpay,Date,CreateTime) values("
+                        Tmpstr = "INSERT INTO PieceRateWorkers (Version,DeptCode,DEPT,NAME,CODE,JOB_TYPE,Hire_Date1,Hire_Date2,PayDate,PayType,Fulldays,Adays,sdays,Arate,Fbonus,TCinvestment,TCinvestmentSupport,SSubsidies,PTIME,AOvalue,ASvalue,ARvalue,RateReached,complement,HighestOvertime,Smoney,SEMoney,LastPpay,SERate,Overhead,OTCRate,Tpay,Date,CreateTime) values("
                         Tmpstr = Tmpstr & j & ",'"
+                        Tmpstr = Tmpstr & SqlText計薪(TmpTable.Rows(i)("DeptCode")) & "','"
                         Tmpstr = Tmpstr & SqlText計薪(TmpTable.Rows(i)("DEPT")) & "','"
                         Tmpstr = Tmpstr & SqlText計薪(TmpTable.Rows(i)("NAME")) & "','"
                         Tmpstr = Tmpstr & SqlText計薪(TmpTable.Rows(i)("CODE")) & "','"
@@ -886,7 +887,7 @@ Public Class CWorkers
         Dim Tmpstr As String
         Dim SqlDataSource1 As SqlDataSource
         Dim Tmpview As DataView
-        Tmpstr = "select z.CODE,z.NAME,z.dept,deptname=d.name from ZlEmployee as z left join ZlDept as d on d.code = z.dept and z.jxfs =01"
+        Tmpstr = "select z.CODE,z.NAME,z.dept,deptname=d.name from ZlEmployee as z left join ZlDept as d on d.code = z.dept where z.jxfs =01"
 
         SqlDataSource1 = New SqlDataSource(connstr, Tmpstr & " and z.state <9 ")
         Tmpview = SqlDataSource1.Select(New DataSourceSelectArguments)

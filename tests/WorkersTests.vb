@@ -57,10 +57,11 @@ Public Class WorkersTests
         StandIn.Start("ASO=workers_aso.sql", "XyHr=workers_xyhr.sql")
         Dim t As DataTable = CWorkers.TransTable計薪獨立新增(MakeSalary.GetBaseData獨立新增("D001"), 1500, M)
         CWorkers.InsertPieceRateWorkers計薪獨立新增(M, t)
-        Dim rows As DataTable = StandIn.Rows("select Version,DEPT,Adays,Arate,Fbonus,Smoney from PieceRateWorkers where CODE='D001' order by Version")
+        Dim rows As DataTable = StandIn.Rows("select Version,DeptCode,DEPT,Adays,Arate,Fbonus,Smoney from PieceRateWorkers where CODE='D001' order by Version")
         Assert.Equal({1, 2, 3}, rows.Rows.Cast(Of DataRow)().Select(Function(r) CInt(r("Version"))))
         For Each r As DataRow In rows.Rows
             Assert.Equal("針一組", r("DEPT"))
+            Assert.Equal("6201", r("DeptCode"))
             Assert.Equal({10.0, 0.38, 0.0, 1500.0}, {r("Adays"), r("Arate"), r("Fbonus"), r("Smoney")}.Select(Function(v) CDbl(v)))
         Next
     End Sub
@@ -107,7 +108,8 @@ Public Class WorkersTests
         Assert.Equal({2200.0, 27.0}, CWorkers.GetTCinvestmentAndAdays2("C001", M, "").ToArray().Select(Function(v) CDbl(v)))
         Dim off As DataTable = CWorkers.GetTCinvestmentAndAdays針對放工(M)
         Assert.Equal(26.5, CDbl(off.Select("CODE='C001'")(0)("worktime")))
-        Assert.Equal(7, CWorkers.Get件資所有人員().Rows.Count)
+        ' The piece-rate (jxfs 01) employees only: M001 is paid monthly.
+        Assert.Equal({"A001", "A002", "B001", "B002", "C001", "D001"}, CWorkers.Get件資所有人員().Rows.Cast(Of DataRow)().Select(Function(r) r("CODE").ToString).OrderBy(Function(c) c))
         Assert.Equal(3.0, CWorkers.CAbsenteeismAndLate計薪("A001", M, "Absenteeism"))
         Assert.Equal(2.0, CWorkers.CAbsenteeismAndLate計薪("A001", M, "Late"))
     End Sub
@@ -127,6 +129,10 @@ Public Class WorkersTests
         Assert.Equal(1000.0, CWorkers.CAOvalue計薪("6307", 2000, 1, expected, output, 600), 6)
         Assert.Equal(500.0, CWorkers.CAOvalue計薪("6307", 2000, 0.5, expected, output, 900), 6)
         Assert.Equal(900.0, CWorkers.CAOvalue計薪("6201", 2000, 1, expected, output, 900), 6)
+        ' A department's output and expectation x attendance sum in full: 600.4 + 900.4, 2000 x 0.9231 + 2000 x 0.5.
+        v.Rows(0)("AOvalue") = 600.4 : v.Rows(1)("AOvalue") = 900.4 : v.Rows(0)("Arate") = 0.9231
+        Assert.Equal(1500.8, CDbl(CWorkers.C抓取各組產值計薪(v, basic).Select("Dept_code='6307'")(0)("money")), 6)
+        Assert.Equal(2846.2, CDbl(CWorkers.C抓取出勤率和期望值計薪(v, basic).Select("Dept_code='6307'")(0)("money")), 6)
     End Sub
 
     <Fact>
