@@ -518,7 +518,7 @@ Public Class PayrollDataAccess
         Dim strkqjr As String = "SELECT  a.CODE, smoney=(a.smoney-b.wtotal) FROM PieceRateWorkers as a inner join PayCharge as b on a.code=b.code and a.date=b.date where Version =3 and a.date = @strdate"
 
         Dim strKqyg As String = "select a.code,ppay=(a.ppay-b.wtotal) FROM MonthlySalaryOfCadres as a inner join PayCharge as b on a.code=b.code and a.date=b.date where a.date =@strdate"
-        Dim strKqyg1 As String = "select a.code,smoney=(a.Smoney-b.wtotal) FROM CadresValuebonus as a left join PayCharge as b on a.code=b.code and a.date=b.date where a.date =@strdate"
+        Dim strKqyg1 As String = "select a.code,smoney=(a.Smoney-isnull(b.wtotal,0)) FROM CadresValuebonus as a left join PayCharge as b on a.code=b.code and a.date=b.date where a.date =@strdate"
         Dim Sql As New SqlDataSource(PayrollDataAccess.connstrASO, strkqjr & " union " & strKqyg & " union " & strKqyg1)
         AddSelectValue(Sql, "strdate", strdate)
 

@@ -60,10 +60,14 @@ Public Class PayrollDataAccessTests
         ' The leave days are those of the next month, 201906.
         Assert.Equal({"B001:3", "K001:0", "M001:4", "M003:0"}, withLeave.Rows.Cast(Of DataRow)().Select(Function(r) r("Code") & ":" & r("LeaveDate")).ToArray())
 
+        ' K002, a cadre on leave, has his bonus but no charges yet.
+        StandIn.Execute("ASOConnectionString2", "INSERT INTO CadresValuebonus (DeptCode, DEPT, NAME, CODE, Smoney, DATE) VALUES ('6201', '針車一組', '吳組長', 'K002', 5500, '201905')")
+        StandIn.Execute("XyHrConnectionString", "INSERT INTO ZlEmployee (ID, Code, Name, Dept, ZhiWu, State, jxfs, PyDate) VALUES (9, 'K002', '吳組長', '6201', '62001', 1, '02', '2016-01-01')")
+        StandIn.Execute("XyHrConnectionString", "INSERT INTO Kq_Qqdj (EmpID, QqType, Q0Date, Q1Date, QqDays) VALUES (9, 'G_shiJ', '2019-05-09', '2019-05-09', 1)")
         Dim leaves As DataTable = StandIn.Rows("SELECT Code = E.Code, name = E.Name, Dept = D.Name, sZhiWu = ZW.Name, q0date = Q.Q0Date, q1date = Q.Q1Date, Qqdays = Q.QqDays FROM Kq_Qqdj Q INNER JOIN ZlEmployee E ON Q.EmpID = E.ID LEFT JOIN ZlDept D ON E.Dept = D.Code LEFT JOIN E_ZhiWu ZW ON E.ZhiWu = ZW.Code WHERE Q.QqType = 'G_shiJ' AND Q.Q0Date >= '2019-05-01' AND Q.Q0Date < '2019-06-01' ORDER BY E.Code, Q.Q0Date", "XyHrConnectionString")
         Dim withPay As DataTable = PayrollDataAccess.TransADD人員資訊(leaves, "201905")
         ' B002 has no pay less charges in the month, so his leave is dropped.
-        Assert.Equal({"B001:1.5:4700", "B001:2:4700", "M001:1:2800", "M001:4:2800"}, withPay.Rows.Cast(Of DataRow)().Select(Function(r) r("code") & ":" & r("qqdays") & ":" & CDbl(r("smoney"))).ToArray())
+        Assert.Equal({"B001:1.5:4700", "B001:2:4700", "K002:1:5500", "M001:1:2800", "M001:4:2800"}, withPay.Rows.Cast(Of DataRow)().Select(Function(r) r("code") & ":" & r("qqdays") & ":" & CDbl(r("smoney"))).ToArray())
     End Sub
 
     <Fact>
